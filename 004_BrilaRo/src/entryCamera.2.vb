@@ -1,0 +1,122 @@
+Public Class entryCamera
+    ''' <summary>
+    ''' Selects where Done and Cancel return to: "myProfile", "myWork" or "UpdateEntry". It must be
+    ''' set before the form is shown. Any other value, including the default "", makes both buttons
+    ''' do nothing.
+    ''' </summary>
+    Public entryCameraOrUpdateProfilePicture As String = ""
+    ''' <summary>
+    ''' The capture device opens when the form is constructed, before Load runs.
+    ''' </summary>
+    Dim cap As Emgu.CV.Capture = New Emgu.CV.Capture
+    Public firstname As String
+    Public lastname As String
+    Public middleinitial As String
+    Public age As Integer
+    Public gender As String
+    Public birthdate As String
+    Public email As String
+    Public cellno As String
+    Public facebook As String
+    Public permanentAdd As String
+    Public presentAdd As String
+    Public yearlevel As String
+    Public department As String
+    Public major As String
+    Public exp_grad_date As String
+    Public status As String
+    Public title As String
+    Public description As String
+    Public category As String
+    Public titleTemp As String
+    Public descTemp As String
+    Public categoryTemp As String
+
+    Private Sub entryCamera_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        myFunctions.establishedConnection()
+        Me.cameratimer.Start()
+    End Sub
+
+    Private Sub cameratimer_Tick(sender As Object, e As EventArgs) Handles cameratimer.Tick
+        ' The timer is enabled in the designer with a 1 ms interval, so it pulls a new frame on
+        ' every tick and overwrites the shown image.
+        cameraPicture.Image = cap.QueryFrame().ToBitmap()
+    End Sub
+
+    Private Sub captureBtn_Click(sender As Object, e As EventArgs) Handles captureBtn.Click
+        ' Stopping the timer freezes the last frame in cameraPicture. Done passes on that frozen
+        ' frame.
+        cameratimer.Stop()
+    End Sub
+
+    Private Sub newBtn_Click(sender As Object, e As EventArgs) Handles newBtn.Click
+        cameratimer.Start()
+    End Sub
+
+    Private Sub cancelBtn_Click(sender As Object, e As EventArgs) Handles cancelBtn.Click
+        If entryCameraOrUpdateProfilePicture = "myProfile" Then
+            Dim updateStudentInfoCamera As updateStudentInfo = New updateStudentInfo
+            updateStudentInfoCamera.firstname = firstname
+            updateStudentInfoCamera.lastname = lastname
+            updateStudentInfoCamera.middleinitial = middleinitial
+            updateStudentInfoCamera.birthdate = birthdate
+            updateStudentInfoCamera.email = email
+            updateStudentInfoCamera.cellno = cellno
+            updateStudentInfoCamera.facebook = facebook
+            updateStudentInfoCamera.yearlevel = yearlevel
+            updateStudentInfoCamera.status = status
+            updateStudentInfoCamera.exp_grad_date = exp_grad_date
+            updateStudentInfoCamera.email = email
+            ' Cancel hands back whatever temporaryPicture holds, not the camera frame.
+            updateStudentInfoCamera.profilePicture.Image = temporaryPicture.Image
+            ' Hide keeps this form and its capture alive. If Capture was not pressed, the timer
+            ' keeps ticking.
+            Me.Hide()
+            updateStudentInfoCamera.Show()
+
+        ElseIf entryCameraOrUpdateProfilePicture = "myWork" Then
+            Dim addEntryCamera As addEntry = New addEntry
+            Me.Hide()
+            addEntryCamera.Show()
+        ElseIf entryCameraOrUpdateProfilePicture = "UpdateEntry" Then
+
+        End If
+
+    End Sub
+
+    Private Sub saveBtn_Click(sender As Object, e As EventArgs) Handles saveBtn.Click
+        If entryCameraOrUpdateProfilePicture = "myProfile" Then
+            Dim updateStudentInfoCamera As updateStudentInfo = New updateStudentInfo
+            updateStudentInfoCamera.firstname = firstname
+            updateStudentInfoCamera.lastname = lastname
+            updateStudentInfoCamera.middleinitial = middleinitial
+            updateStudentInfoCamera.birthdate = birthdate
+            updateStudentInfoCamera.email = email
+            updateStudentInfoCamera.cellno = cellno
+            updateStudentInfoCamera.facebook = facebook
+            updateStudentInfoCamera.email = email
+            updateStudentInfoCamera.yearlevel = yearlevel
+            updateStudentInfoCamera.exp_grad_date = exp_grad_date
+            updateStudentInfoCamera.status = status
+            ' If Done is pressed without Capture, this is simply the latest live frame.
+            updateStudentInfoCamera.profilePicture.Image = cameraPicture.Image
+            Me.Hide()
+            updateStudentInfoCamera.Show()
+        ElseIf entryCameraOrUpdateProfilePicture = "myWork" Then
+            Dim addEntryCamera As addEntry = New addEntry
+            addEntryCamera.entryPicture.Image = cameraPicture.Image
+            Me.Hide()
+            addEntryCamera.Show()
+        ElseIf entryCameraOrUpdateProfilePicture = "UpdateEntry" Then
+            Dim updateEntryCamera As updateEntry = New updateEntry
+            updateEntryCamera.entryImageUpdate.Image = cameraPicture.Image
+            updateEntryCamera.titleTxt.Text = title
+            updateEntryCamera.descriptionTxt.Text = description
+            updateEntryCamera.categoryCombo.Text = category
+            updateEntryCamera.titleTemp = titleTemp
+            updateEntryCamera.descTemp = descTemp
+            Me.Hide()
+            updateEntryCamera.Show()
+        End If
+    End Sub
+End Class

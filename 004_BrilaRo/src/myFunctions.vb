@@ -1,0 +1,23 @@
+Imports System
+Imports MySql.Data.MySqlClient
+
+Module myFunctions
+
+    Public result As Integer
+
+    Public rs As MySqlDataReader
+    Public conn As New MySqlConnection
+    Public pst As New MySqlCommand
+
+    Public studentIdIn As String
+
+    Public itemClicked As String
+
+    Sub establishedConnection()
+        ' Replaces the shared connection with a new, unopened one; callers must open it
+        ' themselves.
+        conn = New MySqlConnection()
+        conn.ConnectionString = "server=localhost;port=3306;username=root;password=;database=phinmaui_eportfolio"
+    End Sub
+
+End Module

@@ -1,4 +1,4 @@
-Public Class entryCamera
+Partial Public Class entryCamera
     ''' <summary>
     ''' Selects where Done and Cancel return to: "myProfile", "myWork" or "UpdateEntry". It must be
     ''' set before the form is shown. Any other value, including the default "", makes both buttons

@@ -1,14 +1,14 @@
 Imports Emgu.CV
 Imports Emgu.CV.Structure
 Imports Emgu.CV.CvEnum
-Public Class entryCamera
+Partial Public Class entryCamera
 
 
     Private VideoSource As IVideoSource
     Private MotionDetector As IMotionDetector
     Private notAlive As System.Exception
 
-    Private Sub camera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles camera.Click
+    Private Sub camera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cameraPicture.Click
 
     End Sub
     Delegate Sub ShowErrorDelegate(ByVal message As String)

@@ -4,21 +4,30 @@ Imports System.ComponentModel
 
 Namespace Microsoft.VisualBasic.PowerPacks
 
+    ''' <summary>
+    ''' Draws its shapes on its parent's surface, beneath the parent's other controls; the container
+    ''' itself stays hidden so that it covers nothing.
+    ''' </summary>
     Public Class ShapeContainer
         Inherits Control
 
         Public ReadOnly Property Shapes As New List(Of Shape)
 
         Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint, True)
-            BackColor = Color.Transparent
+            Visible = False
         End Sub
 
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.Paint, AddressOf DrawShapes
+        End Sub
+
+        Private Sub DrawShapes(sender As Object, e As PaintEventArgs)
+            e.Graphics.TranslateTransform(Left, Top)
             For Each shape In Shapes
                 If shape.Visible Then shape.Draw(e.Graphics)
             Next
+            e.Graphics.ResetTransform()
         End Sub
     End Class
 

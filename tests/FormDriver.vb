@@ -34,18 +34,26 @@ Public Module FormDriver
     End Function
 
     ''' <summary>
-    ''' Clicks the control and returns the text of each message box that it shows, answering them in
-    ''' turn with the given results and OK after those.
+    ''' Clicks the control and returns the text of each message box that it shows. The answers are
+    ''' taken in turn: a DialogResult answers a message box (OK once they run out), a path picks that
+    ''' file in a file dialog.
     ''' </summary>
-    Public Function Click(form As Form, controlName As String, ParamArray answers() As DialogResult) As List(Of String)
+    Public Function Click(form As Form, controlName As String, ParamArray answers() As Object) As List(Of String)
         Dim seen As New List(Of String)
-        Dim pending As New Queue(Of DialogResult)(answers)
+        Dim pending As New Queue(Of Object)(answers)
         Dim timer As New Timer With {.Interval = 20}
         AddHandler timer.Tick,
             Sub()
-                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm").ToList()
-                    seen.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                    box.DialogResult = If(pending.Count > 0, pending.Dequeue(), DialogResult.OK)
+                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.Modal).ToList()
+                    Dim answer = If(pending.Count > 0, pending.Dequeue(), DialogResult.OK)
+                    If dialog.GetType().Name = "MessageBoxForm" Then
+                        seen.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
+                        dialog.DialogResult = DirectCast(answer, DialogResult)
+                    Else
+                        Dim label = dialog.Controls.OfType(Of Label)().Single(Function(l) l.Text = "File name:")
+                        dialog.Controls.OfType(Of ComboBox)().OrderBy(Function(c) Math.Abs(c.Top - label.Top)).First().Text = CStr(answer)
+                        dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
+                    End If
                 Next
             End Sub
         timer.Start()
@@ -60,6 +68,32 @@ Public Module FormDriver
             timer.Dispose()
         End Try
         Return seen
+    End Function
+
+    ''' <summary>Lets the forms handle their events and timers for a while.</summary>
+    Public Sub Pump(milliseconds As Integer)
+        Dim until = Date.Now.AddMilliseconds(milliseconds)
+        While Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        End While
+    End Sub
+
+    ''' <summary>A picture file of the given size and colour.</summary>
+    Public Function PictureFile(width As Integer, height As Integer, color As Color) As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), NewId() & ".png")
+        Using image As New Bitmap(width, height), g = Graphics.FromImage(image)
+            g.Clear(color)
+            image.Save(path, Imaging.ImageFormat.Png)
+        End Using
+        Return path
+    End Function
+
+    ''' <summary>The size of a stored picture.</summary>
+    Public Function StoredSize(data As Object) As Size
+        Using image = Drawing.Image.FromStream(New IO.MemoryStream(DirectCast(data, Byte())))
+            Return image.Size
+        End Using
     End Function
 
     Public Function Show(Of T As {Form, New})() As T

@@ -31,6 +31,23 @@ Partial Public Class entryCamera
     Public titleTemp As String
     Public descTemp As String
     Public categoryTemp As String
+    Public id, course, streetBrgy, cityTown, province, objective, tertiary, secondary, primary As String
+
+    ''' <summary>
+    ''' Hands the profile values that only the update form holds on to the update form that Done or
+    ''' Cancel opens, so that its save keeps them.
+    ''' </summary>
+    Private Sub handOnProfile(form As updateStudentInfo)
+        form.id = id
+        form.course = course
+        form.streetBrgy = streetBrgy
+        form.cityTown = cityTown
+        form.province = province
+        form.objective = objective
+        form.tertiary = tertiary
+        form.secondary = secondary
+        form.primary = primary
+    End Sub
 
     Private Sub entryCamera_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         myFunctions.establishedConnection()
@@ -67,6 +84,7 @@ Partial Public Class entryCamera
             updateStudentInfoCamera.status = status
             updateStudentInfoCamera.exp_grad_date = exp_grad_date
             updateStudentInfoCamera.email = email
+            handOnProfile(updateStudentInfoCamera)
             ' Cancel hands back whatever temporaryPicture holds, not the camera frame.
             updateStudentInfoCamera.profilePicture.Image = temporaryPicture.Image
             ' Hide keeps this form and its capture alive. If Capture was not pressed, the timer
@@ -98,6 +116,7 @@ Partial Public Class entryCamera
             updateStudentInfoCamera.yearlevel = yearlevel
             updateStudentInfoCamera.exp_grad_date = exp_grad_date
             updateStudentInfoCamera.status = status
+            handOnProfile(updateStudentInfoCamera)
             ' If Done is pressed without Capture, this is simply the latest live frame.
             updateStudentInfoCamera.profilePicture.Image = cameraPicture.Image
             Me.Hide()

@@ -27,7 +27,7 @@ Public Class forgotpassword
 
                     SmtpServer.Port = 587
                     SmtpServer.EnableSsl = True
-                    SmtpServer.Host = "smtp.gmail.com"
+                    SmtpServer.Host = My.Settings.SmtpHost
 
                     e = New MailMessage()
                     e.From = New MailAddress(emailTxt.Text)

@@ -321,6 +321,15 @@ Public Class updateStudentInfo
         entryCamera.status = status
         entryCamera.email = emailTxt.Text
         entryCamera.exp_grad_date = exp_grad_date_combo.Text
+        entryCamera.id = id
+        entryCamera.course = courseCombo.Text
+        entryCamera.streetBrgy = streetBrgyTxt.Text
+        entryCamera.cityTown = cityTownTxt.Text
+        entryCamera.province = provinceTxt.Text
+        entryCamera.objective = objectiveTxt.Text
+        entryCamera.tertiary = tertiaryTxt.Text
+        entryCamera.secondary = secondaryTxt.Text
+        entryCamera.primary = primaryTxt.Text
         entryCamera.temporaryPicture.Image = profilePicture.Image
         entryCamera.entryCameraOrUpdateProfilePicture = "myProfile"
         Me.Hide()

@@ -40,8 +40,8 @@ End Namespace
 Namespace Emgu.CV.CvEnum
 
     Public Enum FrameSize
-        Width = 320
-        Height = 240
+        Width = 160
+        Height = 120
     End Enum
 
 End Namespace

@@ -39,6 +39,10 @@ Public Module FormDriver
     ''' file in a file dialog.
     ''' </summary>
     Public Function Click(form As Form, controlName As String, ParamArray answers() As Object) As List(Of String)
+        Return ClickOn(Find(Of Control)(form, controlName), answers)
+    End Function
+
+    Public Function ClickOn(target As Control, ParamArray answers() As Object) As List(Of String)
         Dim seen As New List(Of String)
         Dim pending As New Queue(Of Object)(answers)
         Dim timer As New Timer With {.Interval = 20}
@@ -58,7 +62,6 @@ Public Module FormDriver
             End Sub
         timer.Start()
         Try
-            Dim target = Find(Of Control)(form, controlName)
             If TypeOf target Is Button Then
                 DirectCast(target, Button).PerformClick()
             Else

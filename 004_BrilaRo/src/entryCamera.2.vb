@@ -31,6 +31,8 @@ Partial Public Class entryCamera
     Public titleTemp As String
     Public descTemp As String
     Public categoryTemp As String
+    ''' <summary>The key of the entry that the update form opened this form for.</summary>
+    Public itemClicked As String
     Public id, course, streetBrgy, cityTown, province, objective, tertiary, secondary, primary As String
 
     ''' <summary>
@@ -97,7 +99,10 @@ Partial Public Class entryCamera
             Me.Hide()
             addEntryCamera.Show()
         ElseIf entryCameraOrUpdateProfilePicture = "UpdateEntry" Then
-
+            Dim updateEntryCamera As updateEntry = New updateEntry
+            updateEntryCamera.itemClicked = itemClicked
+            Me.Hide()
+            updateEntryCamera.Show()
         End If
 
     End Sub
@@ -128,14 +133,16 @@ Partial Public Class entryCamera
             addEntryCamera.Show()
         ElseIf entryCameraOrUpdateProfilePicture = "UpdateEntry" Then
             Dim updateEntryCamera As updateEntry = New updateEntry
+            updateEntryCamera.itemClicked = itemClicked
+            Me.Hide()
+            ' Shown first: its Load reloads the stored entry, which the frame and the edits then replace.
+            updateEntryCamera.Show()
             updateEntryCamera.entryImageUpdate.Image = cameraPicture.Image
             updateEntryCamera.titleTxt.Text = title
             updateEntryCamera.descriptionTxt.Text = description
             updateEntryCamera.categoryCombo.Text = category
             updateEntryCamera.titleTemp = titleTemp
             updateEntryCamera.descTemp = descTemp
-            Me.Hide()
-            updateEntryCamera.Show()
         End If
     End Sub
 End Class

@@ -142,6 +142,7 @@ Public Class updateEntry
     Private Sub startCameraBtn_Click(sender As System.Object, e As System.EventArgs) Handles startCameraBtn.Click
         Dim frmCam As New entryCamera
         frmCam.entryCameraOrUpdateProfilePicture = "UpdateEntry"
+        frmCam.itemClicked = itemClicked
         frmCam.title = titleTxt.Text
         frmCam.description = descriptionTxt.Text
         frmCam.category = categoryCombo.Text

@@ -73,6 +73,20 @@ Public Module FormDriver
         Return seen
     End Function
 
+    ''' <summary>Clicks the row of the grid whose first cell holds the value, as a user would.</summary>
+    Public Sub ClickRow(form As Form, gridName As String, value As String)
+        Dim grid = Find(Of DataGridView)(form, gridName)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = value)
+        grid.CurrentCell = row.Cells(0)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row.Index)})
+    End Sub
+
+    ''' <summary>The rows of the grid, each as its cells' text joined by |.</summary>
+    Public Function Rows(form As Form, gridName As String) As List(Of String)
+        Return Find(Of DataGridView)(form, gridName).Rows.Cast(Of DataGridViewRow)().
+            Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))).ToList()
+    End Function
+
     ''' <summary>Lets the forms handle their events and timers for a while.</summary>
     Public Sub Pump(milliseconds As Integer)
         Dim until = Date.Now.AddMilliseconds(milliseconds)

@@ -4,6 +4,8 @@ Public Class Achievements
 
     Private Sub Achievements_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         establishedConnection()
+        ' The selection is shared with the other forms, so a new form starts with none.
+        itemClicked = ""
         loadAchievements()
     End Sub
 

@@ -68,6 +68,8 @@ Public Class Certifications
 
     Private Sub Certifications_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         establishedConnection()
+        ' The selection is shared with the other forms, so a new form starts with none.
+        itemClicked = ""
         loadCertificates()
     End Sub
 

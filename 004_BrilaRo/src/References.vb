@@ -29,6 +29,8 @@ Public Class References
 
     Private Sub References_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         establishedConnection()
+        ' The selection is shared with the other forms, so a new form starts with none.
+        itemClicked = ""
         loadReferences()
     End Sub
 

@@ -86,6 +86,8 @@ Public Class Seminars
     Private Sub Seminars_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This runs first because loadSeminars uses conn.
         establishedConnection()
+        ' The selection is shared with the other forms, so a new form starts with none.
+        itemClicked = ""
         loadSeminars()
     End Sub
 

@@ -96,6 +96,14 @@ Public Module FormDriver
         End While
     End Sub
 
+    ''' <summary>Lets the forms work until the condition holds, ten seconds at the most.</summary>
+    Public Sub PumpUntil(condition As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(10)
+        While Not condition() AndAlso Date.Now < until
+            Pump(20)
+        End While
+    End Sub
+
     ''' <summary>A picture file of the given size and colour.</summary>
     Public Function PictureFile(width As Integer, height As Integer, color As Color) As String
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), NewId() & ".png")

@@ -25,7 +25,7 @@ Public Class ProfileTests
         Find(Of TextBox)(form, "fnametxt").Text = "Anna"
         Find(Of TextBox)(form, "cellNoTxt").Text = "912345678"
         Click(form, "browseBtn", PictureFile(50, 40, Color.Red))
-        Pump(300)
+        PumpUntil(Function() Find(Of PictureBox)(form, "profilePicture").Image.Width = 50)
         Assert.Equal({"Account has been successfully updated"}, Click(form, "saveBtn"))
 
         Dim row = Student(id)

@@ -24,7 +24,7 @@ Public Class WorkTests
         Dim form = Shown(Of addEntry)()
         Fill(form, title, title & " described")
         Click(form, "browseBtn", PictureFile(picture.Width, picture.Height, Color.Blue))
-        Pump(300)
+        PumpUntil(Function() Find(Of PictureBox)(form, "entryPicture").Image.Size = picture)
         Return Click(form, "saveBtn")
     End Function
 
@@ -112,7 +112,7 @@ Public Class WorkTests
         Assert.Equal("Poster", Find(Of TextBox)(form, "titleTxt").Text)
         Find(Of TextBox)(form, "titleTxt").Text = "Banner"
         Click(form, "browseBtn", PictureFile(40, 10, Color.Green))
-        Pump(300)
+        PumpUntil(Function() Find(Of PictureBox)(form, "entryImageUpdate").Image.Width = 40)
         Assert.Equal({"Entry has been updated successfully"}, Click(form, "updateEntryBtn"))
         Assert.Equal("Banner", Entry(student)("title"))
         Assert.Equal(New Size(40, 10), StoredSize(Entry(student)("picture")))

@@ -37,9 +37,12 @@ if ! (exec 3<>/dev/tcp/127.0.0.1/587) 2>/dev/null; then
 fi
 
 if [ -z "${DISPLAY:-}" ]; then
-  (Xvfb :99 -screen 0 1366x768x24 >/dev/null 2>&1 &)
+  if ! pgrep -f "Xvfb :99" >/dev/null; then
+    rm -f /tmp/.X99-lock /tmp/.X11-unix/X99
+    (Xvfb :99 -screen 0 1366x768x24 >/dev/null 2>&1 &)
+    sleep 2
+  fi
   export DISPLAY=:99
-  sleep 2
 fi
 export MONO_IOMAP=all
 

@@ -16,7 +16,7 @@ fi
 if ! mysqladmin -uroot -h127.0.0.1 ping >/dev/null 2>&1; then
   mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld
   (mysqld_safe --user=mysql >/dev/null 2>&1 &)
-  for _ in $(seq 60); do mysqladmin -uroot ping >/dev/null 2>&1 && break; sleep 1; done
+  for _ in $(seq 60); do mysql -uroot -e 'SELECT 1' >/dev/null 2>&1 && break; sleep 1; done
   mysql -uroot -e "ALTER USER root@localhost IDENTIFIED VIA mysql_native_password USING PASSWORD('')"
 fi
 mysql -uroot -h127.0.0.1 < 004_BrilaRo/database/phinmaui_eportfolio.sql

@@ -12,6 +12,13 @@ Public Class WorkTests
         Return student
     End Function
 
+    ''' <summary>Opens My works and adds the entry Poster with a 30x20 picture; returns the student's id.</summary>
+    Private Shared Function OpenWorkWithPoster() As String
+        Dim student = OpenWork()
+        AddEntry("Poster", New Size(30, 20))
+        Return student
+    End Function
+
     Private Shared Sub Fill(form As addEntry, title As String, description As String)
         Find(Of TextBox)(form, "titleTxt").Text = title
         Find(Of RichTextBox)(form, "descriptionTxt").Text = description
@@ -19,8 +26,8 @@ Public Class WorkTests
     End Sub
 
     ''' <summary>Adds an entry with a picture from a file through addEntry and returns to myWork.</summary>
-    Private Shared Function AddEntry(work As myWork, title As String, picture As Size) As List(Of String)
-        Click(work, "addEntryBtn")
+    Private Shared Function AddEntry(title As String, picture As Size) As List(Of String)
+        Click(Shown(Of myWork)(), "addEntryBtn")
         Dim form = Shown(Of addEntry)()
         Fill(form, title, title & " described")
         Click(form, "browseBtn", PictureFile(picture.Width, picture.Height, Color.Blue))
@@ -53,9 +60,8 @@ Public Class WorkTests
     <Fact>
     Public Sub AddedEntryIsListedWithItsPictureAndLogged()
         Dim student = OpenWork()
+        Assert.Equal({"Poster entry has been successfully added"}, AddEntry("Poster", New Size(30, 20)))
         Dim work = Shown(Of myWork)()
-        Assert.Equal({"Poster entry has been successfully added"}, AddEntry(work, "Poster", New Size(30, 20)))
-        work = Shown(Of myWork)()
         Assert.Equal(New Size(30, 20), Pictures(work).Single().Image.Size)
         Dim row = Entry(student)
         Assert.Equal("Ana Reyes", row("publishedby"))
@@ -67,9 +73,7 @@ Public Class WorkTests
 
     <Fact>
     Public Sub AddEntryRefusesMissingFieldsAndADuplicateDescription()
-        Dim student = OpenWork()
-        Dim work = Shown(Of myWork)()
-        AddEntry(work, "Poster", New Size(30, 20))
+        Dim student = OpenWorkWithPoster()
         Click(Shown(Of myWork)(), "addEntryBtn")
         Dim form = Shown(Of addEntry)()
         Fill(form, "Again", "Poster described")
@@ -84,10 +88,8 @@ Public Class WorkTests
 
     <Fact>
     Public Sub ViewEntryShowsTheStoredEntry()
-        Dim student = OpenWork()
+        Dim student = OpenWorkWithPoster()
         Dim work = Shown(Of myWork)()
-        AddEntry(work, "Poster", New Size(30, 20))
-        work = Shown(Of myWork)()
         ClickOn(Pictures(work).Single().Parent.Controls.OfType(Of Button)().Single())
         Dim preview = Shown(Of entryPreview)()
         Assert.Equal("Poster", Find(Of TextBox)(preview, "titleTxt").Text)
@@ -102,10 +104,8 @@ Public Class WorkTests
 
     <Fact>
     Public Sub UpdateEntrySavesTextAndPictureAndLogs()
-        Dim student = OpenWork()
+        Dim student = OpenWorkWithPoster()
         Dim work = Shown(Of myWork)()
-        AddEntry(work, "Poster", New Size(30, 20))
-        work = Shown(Of myWork)()
         ClickOn(Pictures(work).Single())
         Click(work, "updateBtn")
         Dim form = Shown(Of updateEntry)()
@@ -122,10 +122,8 @@ Public Class WorkTests
 
     <Fact>
     Public Sub DeleteRemovesTheEntryAndLogs()
-        Dim student = OpenWork()
+        Dim student = OpenWorkWithPoster()
         Dim work = Shown(Of myWork)()
-        AddEntry(work, "Poster", New Size(30, 20))
-        work = Shown(Of myWork)()
         ClickOn(Pictures(work).Single())
         Assert.Equal({"Are you sure do you want to delete this entry?", "Entry has been successfully deleted"},
                      Click(work, "deleteEntryBtn", DialogResult.Yes))
@@ -136,10 +134,8 @@ Public Class WorkTests
 
     <Fact>
     Public Sub UpdateAndDeleteNeedAClickedPicture()
-        Dim student = OpenWork()
+        OpenWorkWithPoster()
         Dim work = Shown(Of myWork)()
-        AddEntry(work, "Poster", New Size(30, 20))
-        work = Shown(Of myWork)()
         Assert.Equal({"Please choose an entry"}, Click(work, "updateBtn"))
         Assert.Equal({"Please click a picture entry to delete"}, Click(work, "deleteEntryBtn"))
         Assert.Single(Pictures(work))
@@ -148,8 +144,7 @@ Public Class WorkTests
     <Fact>
     Public Sub CameraFrameBecomesTheNewEntrysPicture()
         Dim student = OpenWork()
-        Dim work = Shown(Of myWork)()
-        Click(work, "addEntryBtn")
+        Click(Shown(Of myWork)(), "addEntryBtn")
         Click(Shown(Of addEntry)(), "startCameraBtn")
         Click(Shown(Of entryCamera)(), "cancelBtn")
         Click(Shown(Of addEntry)(), "startCameraBtn")
@@ -163,9 +158,7 @@ Public Class WorkTests
 
     <Fact>
     Public Sub CameraFromUpdateEntryKeepsTheFrameTheEditsAndTheKey()
-        Dim student = OpenWork()
-        Dim work = Shown(Of myWork)()
-        AddEntry(work, "Poster", New Size(30, 20))
+        Dim student = OpenWorkWithPoster()
         ClickOn(Pictures(Shown(Of myWork)()).Single())
         Click(Shown(Of myWork)(), "updateBtn")
         Click(Shown(Of updateEntry)(), "startCameraBtn")

@@ -77,8 +77,11 @@ Public Module FormDriver
     Public Sub ClickRow(form As Form, gridName As String, value As String)
         Dim grid = Find(Of DataGridView)(form, gridName)
         Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = value)
-        grid.CurrentCell = row.Cells(0)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row.Index)})
+        Dim cell = grid.GetCellDisplayRectangle(0, row.Index, False)
+        Dim press As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)
+        For Each handler In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {press})
+        Next
     End Sub
 
     ''' <summary>The rows of the grid, each as its cells' text joined by |.</summary>

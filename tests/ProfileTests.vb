@@ -80,13 +80,15 @@ Public Class ProfileTests
 
         Dim form = Shown(Of updateStudentInfo)()
         Assert.Same(frozen, Find(Of PictureBox)(form, "profilePicture").Image)
+        Assert.Equal("Grow", Find(Of TextBox)(form, "objectiveTxt").Text)
         Click(form, "saveBtn")
         Dim row = Student(id)
         For Each pair In {({"course", "Information Technology"}), ({"street_brgy", "Rizal St"}), ({"city_town", "Iloilo"}), ({"province", "Guimaras"}),
                           ({"ter", "CPU"}), ({"sec", "ISHS"}), ({"pri", "IES"}), ({"email", "ana@example.com"})}
             Assert.Equal(pair(1), row(pair(0)))
         Next
-        Assert.StartsWith("Objective: ", CStr(row("objectives")))
+        Assert.Equal("Objective: Grow", row("objectives"))
+        Assert.Equal("Objective: Grow", Find(Of Label)(Shown(Of myProfile)(), "objectiveLbl").Text)
         Dim photos = Query("SELECT photo FROM pictures WHERE id = @p0", id)
         Assert.Equal(1, photos.Rows.Count)
         Assert.Equal(frozen.Size, StoredSize(photos.Rows(0)(0)))

@@ -19,18 +19,19 @@ Public Class RecordsTests
         Return Click(form, "addBtn")
     End Function
 
-    ''' <summary>Adds two items, lists them, clicks one, deletes it and goes back to the panel.</summary>
+    ''' <summary>Adds two items, lists them, clicks one then the other, deletes it and goes back to the panel.</summary>
     Private Shared Sub ListAddSelectDelete(Of T As Form)(tile As String, textBox As String, grid As String, added As String)
         Dim form = Open(Of T)(tile)
         Assert.Equal({added}, Add(form, textBox, "Alpha", "2020"))
         Add(form, textBox, "Beta", "2021")
         Assert.Equal({"Alpha|2020", "Beta|2021"}, Rows(form, grid))
         ClickRow(form, grid, "Alpha")
-        Assert.Equal("Alpha", Find(Of TextBox)(form, textBox).Text)
-        Assert.Equal("2020", Find(Of ComboBox)(form, "yearTakenCombo").Text)
+        ClickRow(form, grid, "Beta")
+        Assert.Equal("Beta", Find(Of TextBox)(form, textBox).Text)
+        Assert.Equal("2021", Find(Of ComboBox)(form, "yearTakenCombo").Text)
         Assert.Equal({"Are you sure you want to delete this item?", "Item has been deleted successfully"},
                      Click(form, "deleteBtn", DialogResult.Yes))
-        Assert.Equal({"Beta|2021"}, Rows(form, grid))
+        Assert.Equal({"Alpha|2020"}, Rows(form, grid))
         Click(form, "cancelBtn")
         Assert.NotNull(Shown(Of student_panel)())
     End Sub

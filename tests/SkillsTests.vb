@@ -26,29 +26,38 @@ Public Class SkillsTests
     Public Sub SkillIsAddedListedSelectedAndDeleted()
         Dim form = OpenSkills()
         Assert.Equal({"Skill has been added successfully"}, AddSkill(form, "VB", "3", 4))
-        Assert.Equal({"VB|3|4"}, Rows(form, "skillsTable"))
+        AddSkill(form, "SQL", "1", 2)
+        Assert.Equal({"VB|3|4", "SQL|1|2"}, Rows(form, "skillsTable"))
         Assert.Equal("", Find(Of TextBox)(form, "skillTxt").Text)
         ClickRow(form, "skillsTable", "VB")
-        Assert.Equal("3", Find(Of TextBox)(form, "yearOfExperienceSkillTxt").Text)
         Assert.Equal("4", Checked(form, "skillPro"))
+        ClickRow(form, "skillsTable", "SQL")
+        Assert.Equal("1", Find(Of TextBox)(form, "yearOfExperienceSkillTxt").Text)
+        Assert.Equal("2", Checked(form, "skillPro"))
         Assert.Equal({"Are you sure you want to delete this item?", "Item has been deleted successfully"},
                      Click(form, "deleteSkillBtn", DialogResult.Yes))
-        Assert.Empty(Rows(form, "skillsTable"))
+        Assert.Equal({"VB|3|4"}, Rows(form, "skillsTable"))
         Click(form, "cancelBtn")
         Assert.NotNull(Shown(Of student_panel)())
     End Sub
 
     <Fact>
-    Public Sub SkillRulesRefuseDuplicateEmptyAndDeleteWithoutSkill()
+    Public Sub SkillRulesRefuseDuplicateEmptyAndDeleteWithoutARowClicked()
         Dim form = OpenSkills()
         AddSkill(form, "VB", "3", 2)
         Assert.Equal({"Skill already exist in the list"}, AddSkill(form, "VB", "5", 5))
         Assert.Equal({"Please fill up all the required fields"}, AddSkill(form, "SQL", "", 1))
+        Find(Of CheckBox)(form, "skillPro1").Checked = True
         Find(Of CheckBox)(form, "skillPro3").Checked = True
         Assert.Equal("3", Checked(form, "skillPro"))
-        Find(Of TextBox)(form, "skillTxt").Text = ""
+        Find(Of CheckBox)(form, "skillPro3").Checked = False
+        Assert.Equal("", Checked(form, "skillPro"))
+        Find(Of TextBox)(form, "skillTxt").Text = "Excel"
+        Find(Of TextBox)(form, "yearOfExperienceSkillTxt").Text = "1"
+        Click(form, "addSkillBtn")
+        Find(Of TextBox)(form, "skillTxt").Text = "VB"
         Assert.Equal({"Please select an item to delete"}, Click(form, "deleteSkillBtn"))
-        Assert.Equal({"VB|3|2"}, Rows(form, "skillsTable"))
+        Assert.Equal({"VB|3|2", "Excel|1|0"}, Rows(form, "skillsTable"))
     End Sub
 
     <Fact>
@@ -76,7 +85,7 @@ Public Class SkillsTests
         Find(Of TextBox)(form, "languageTxt").Text = "English"
         Assert.Equal({"Language already exist in the list"}, Click(form, "addLanguageBtn"))
         Assert.Equal({"English|0|0"}, Rows(form, "languagesTable"))
-        Find(Of TextBox)(form, "languageTxt").Text = ""
+        Find(Of TextBox)(form, "languageTxt").Text = "English"
         Assert.Equal({"Please select an item to delete"}, Click(form, "deleteLanguageBtn"))
     End Sub
 

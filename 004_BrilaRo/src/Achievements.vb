@@ -150,8 +150,8 @@ Public Class Achievements
         i = 0
 
         While i <= achievementsTable.Rows.Count - 1
-            ' With FullRowSelect and MultiSelect off, at most one row has its first cell selected.
-            If achievementsTable.Rows(i).Cells(0).Selected = True Then
+            ' The clicked row, which may not be selected yet when CellClick is raised.
+            If i = e.RowIndex Then
                 itemClicked = achievementsTable.Rows(i).Cells(0).Value.ToString
                 achievementsTxt.Text = achievementsTable.Rows(i).Cells(0).Value.ToString
                 yearTakenCombo.Text = achievementsTable.Rows(i).Cells(1).Value.ToString

@@ -119,9 +119,9 @@ Public Class Certifications
     End Sub
 
     Private Sub certificatesTable_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles certificatesTable.CellClick
-        ' With MultiSelect off and full-row selection, at most one row matches.
+        ' Only the row that the click names matches.
         For i = 0 To certificatesTable.Rows.Count - 1 Step 1
-            If certificatesTable.Rows(i).Cells(0).Selected = True Then
+            If i = e.RowIndex Then
                 ' itemClicked holds the description the delete button will remove.
                 itemClicked = certificatesTable.Rows(i).Cells(0).Value.ToString
                 certicateTxt.Text = certificatesTable.Rows(i).Cells(0).Value.ToString

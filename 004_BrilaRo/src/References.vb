@@ -82,9 +82,8 @@ Public Class References
 
     Private Sub referencesTable_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles referencesTable.CellClick
         For i As Integer = 0 To referencesTable.Rows.Count - 1
-            ' FullRowSelect with MultiSelect off leaves at most one row selected, so its Name cell
-            ' becomes itemClicked.
-            If referencesTable.Rows(i).Cells(0).Selected = True Then
+            ' The clicked row's Name cell becomes itemClicked.
+            If i = e.RowIndex Then
                 itemClicked = referencesTable.Rows(i).Cells(0).Value.ToString()
             End If
         Next

@@ -19,7 +19,7 @@ Public Class mySkills
 #Region "General function"
     ''' <summary>
     ''' Resets the skill inputs after an add or delete. A box that was checked raises its
-    ''' CheckedChanged, which only clears the other boxes.
+    ''' CheckedChanged, which clears nothing for an unchecked box.
     ''' </summary>
     Private Sub clearFields()
         skillTxt.Text = ""
@@ -97,6 +97,7 @@ Public Class mySkills
         Else
             ' Boxes are tested from 1 upward, so the lowest checked box wins. Ticking 4 sets prof
             ' to 4, which is sent as the string "4".
+            prof = 0
             If skillPro1.Checked = True Then
                 prof = 1
             ElseIf skillPro2.Checked = True Then
@@ -177,11 +178,11 @@ Public Class mySkills
 
 #Region "Checkbox event"
     ''' <summary>
-    ''' Each handler clears the other four boxes so the group acts as a single choice. Setting an
-    ''' unchecked box to False raises no event, so the handlers do not recurse. Unchecking the
-    ''' current box also runs this and leaves no box checked.
+    ''' Ticking a box clears the other four boxes so the group acts as a single choice. Unchecking
+    ''' a box, by hand or from another handler, clears nothing and leaves no box checked.
     ''' </summary>
     Private Sub skillPro1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles skillPro1.CheckedChanged
+        If skillPro1.Checked = False Then Exit Sub
         skillPro2.Checked = False
         skillPro3.Checked = False
         skillPro4.Checked = False
@@ -189,6 +190,7 @@ Public Class mySkills
     End Sub
 
     Private Sub skillPro2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles skillPro2.CheckedChanged
+        If skillPro2.Checked = False Then Exit Sub
         skillPro1.Checked = False
         skillPro3.Checked = False
         skillPro4.Checked = False
@@ -196,6 +198,7 @@ Public Class mySkills
     End Sub
 
     Private Sub skillPro3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles skillPro3.CheckedChanged
+        If skillPro3.Checked = False Then Exit Sub
         skillPro2.Checked = False
         skillPro1.Checked = False
         skillPro4.Checked = False
@@ -203,6 +206,7 @@ Public Class mySkills
     End Sub
 
     Private Sub skillPro4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles skillPro4.CheckedChanged
+        If skillPro4.Checked = False Then Exit Sub
         skillPro2.Checked = False
         skillPro3.Checked = False
         skillPro1.Checked = False
@@ -210,6 +214,7 @@ Public Class mySkills
     End Sub
 
     Private Sub skillPro5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles skillPro5.CheckedChanged
+        If skillPro5.Checked = False Then Exit Sub
         skillPro2.Checked = False
         skillPro3.Checked = False
         skillPro4.Checked = False
@@ -231,6 +236,7 @@ Public Class mySkills
             Try
                 ' The written and spoken ratings are picked independently, each taking the lowest
                 ' checked box first.
+                writtenProf = 0
                 If writPro1.Checked = True Then
                     writtenProf = 1
                 ElseIf writPro2.Checked = True Then
@@ -243,6 +249,7 @@ Public Class mySkills
                     writtenProf = 5
                 End If
 
+                spokenProf = 0
                 If spoPro1.Checked = True Then
                     spokenProf = 1
                 ElseIf spoPro2.Checked = True Then
@@ -325,6 +332,7 @@ Public Class mySkills
     ''' other.
     ''' </summary>
     Private Sub writPro1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles writPro1.CheckedChanged
+        If writPro1.Checked = False Then Exit Sub
         writPro2.Checked = False
         writPro3.Checked = False
         writPro4.Checked = False
@@ -332,6 +340,7 @@ Public Class mySkills
     End Sub
 
     Private Sub writPro2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles writPro2.CheckedChanged
+        If writPro2.Checked = False Then Exit Sub
         writPro1.Checked = False
         writPro3.Checked = False
         writPro4.Checked = False
@@ -339,6 +348,7 @@ Public Class mySkills
     End Sub
 
     Private Sub writPro3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles writPro3.CheckedChanged
+        If writPro3.Checked = False Then Exit Sub
         writPro2.Checked = False
         writPro1.Checked = False
         writPro4.Checked = False
@@ -346,6 +356,7 @@ Public Class mySkills
     End Sub
 
     Private Sub writPro4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles writPro4.CheckedChanged
+        If writPro4.Checked = False Then Exit Sub
         writPro2.Checked = False
         writPro3.Checked = False
         writPro1.Checked = False
@@ -353,6 +364,7 @@ Public Class mySkills
     End Sub
 
     Private Sub writPro5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles writPro5.CheckedChanged
+        If writPro5.Checked = False Then Exit Sub
         writPro2.Checked = False
         writPro3.Checked = False
         writPro4.Checked = False
@@ -360,6 +372,7 @@ Public Class mySkills
     End Sub
 
     Private Sub spoPro1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles spoPro1.CheckedChanged
+        If spoPro1.Checked = False Then Exit Sub
         spoPro2.Checked = False
         spoPro3.Checked = False
         spoPro4.Checked = False
@@ -367,6 +380,7 @@ Public Class mySkills
     End Sub
 
     Private Sub spoPro2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles spoPro2.CheckedChanged
+        If spoPro2.Checked = False Then Exit Sub
         spoPro1.Checked = False
         spoPro3.Checked = False
         spoPro4.Checked = False
@@ -374,6 +388,7 @@ Public Class mySkills
     End Sub
 
     Private Sub spoPro3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles spoPro3.CheckedChanged
+        If spoPro3.Checked = False Then Exit Sub
         spoPro2.Checked = False
         spoPro1.Checked = False
         spoPro4.Checked = False
@@ -381,6 +396,7 @@ Public Class mySkills
     End Sub
 
     Private Sub spoPro4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles spoPro4.CheckedChanged
+        If spoPro4.Checked = False Then Exit Sub
         spoPro2.Checked = False
         spoPro3.Checked = False
         spoPro1.Checked = False
@@ -388,6 +404,7 @@ Public Class mySkills
     End Sub
 
     Private Sub spoPro5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles spoPro5.CheckedChanged
+        If spoPro5.Checked = False Then Exit Sub
         spoPro2.Checked = False
         spoPro3.Checked = False
         spoPro4.Checked = False
@@ -397,13 +414,13 @@ Public Class mySkills
 
 #Region "Select a row event"
     ''' <summary>
-    ''' Copies the selected row into the inputs. FullRowSelect with MultiSelect off leaves at most
-    ''' one row with its first cell selected. The loop scans for that row instead of using e.
+    ''' Copies the clicked row into the inputs. The loop scans for the row that e names, which may
+    ''' not be selected yet when CellClick is raised.
     ''' </summary>
     Private Sub skillsTable_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles skillsTable.CellClick
         Dim proficiency As Integer
         For i = 0 To skillsTable.Rows.Count - 1
-            If skillsTable.Rows(i).Cells(0).Selected Then
+            If i = e.RowIndex Then
                 itemClicked = skillsTable.Rows(i).Cells(0).Value.ToString
                 skillTxt.Text = skillsTable.Rows(i).Cells(0).Value.ToString
                 yearOfExperienceSkillTxt.Text = skillsTable.Rows(i).Cells(1).Value.ToString
@@ -445,10 +462,10 @@ Public Class mySkills
     End Sub
 
     ''' <summary>
-    ''' The guard tests skillTxt, but the row removed is the one named by itemClicked.
+    ''' The guard and the delete both use itemClicked, the row clicked last.
     ''' </summary>
     Private Sub deleteSkillBtn_Click(sender As System.Object, e As System.EventArgs) Handles deleteSkillBtn.Click
-        If skillTxt.Text = "" Then
+        If itemClicked = "" Then
             MessageBox.Show("Please select an item to delete", "Delete", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             Dim ans As Integer
@@ -485,7 +502,7 @@ Public Class mySkills
     Private Sub languagesTable_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles languagesTable.CellClick
         Dim writprof, sproficiency As Integer
         For i = 0 To languagesTable.Rows.Count - 1
-            If languagesTable.Rows(i).Cells(0).Selected Then
+            If i = e.RowIndex Then
                 itemClicked = languagesTable.Rows(i).Cells(0).Value.ToString
                 languageTxt.Text = languagesTable.Rows(i).Cells(0).Value.ToString
                 writprof = CInt(languagesTable.Rows(i).Cells(1).Value.ToString)
@@ -560,7 +577,7 @@ Public Class mySkills
     ''' Mirrors deleteSkillBtn_Click for the languages table.
     ''' </summary>
     Private Sub deleteLanguageBtn_Click(sender As System.Object, e As System.EventArgs) Handles deleteLanguageBtn.Click
-        If languageTxt.Text = "" Then
+        If itemClicked = "" Then
             MessageBox.Show("Please select an item to delete", "Delete", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             Dim ans As Integer

@@ -96,7 +96,7 @@ Public Class updateStudentInfo
             End If
             conn.Close()
 
-            objectiveTxt.Text = objective
+            objectiveTxt.Text = If(Strings.Left(objective, 11) = "Objective: ", Mid(objective, 12), objective)
             tertiaryTxt.Text = tertiary
             secondaryTxt.Text = secondary
             primaryTxt.Text = primary
@@ -174,7 +174,7 @@ Public Class updateStudentInfo
                       "province = @province  WHERE id = @id"
 
                         pst = New MySqlCommand(query_insert_personalInfo, conn)
-                        ' The prefix is added to whatever the box holds on every save.
+                        ' The prefix is added on every save; Load takes it off the box again.
                         pst.Parameters.AddWithValue("@objectives", "Objective: " & objectiveTxt.Text)
                         pst.Parameters.AddWithValue("@pri", primaryTxt.Text)
                         pst.Parameters.AddWithValue("@sec", secondaryTxt.Text)

@@ -39,7 +39,7 @@ fi
 if [ -z "${DISPLAY:-}" ]; then
   if ! pgrep -f "Xvfb :99" >/dev/null; then
     rm -f /tmp/.X99-lock /tmp/.X11-unix/X99
-    (Xvfb :99 -screen 0 1366x768x24 >/dev/null 2>&1 &)
+    (Xvfb :99 -screen 0 1920x1080x24 >/dev/null 2>&1 &)
     sleep 2
   fi
   export DISPLAY=:99

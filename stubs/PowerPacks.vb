@@ -22,6 +22,14 @@ Namespace Microsoft.VisualBasic.PowerPacks
             If Parent IsNot Nothing Then AddHandler Parent.Paint, AddressOf DrawShapes
         End Sub
 
+        ''' <summary>Moves the shapes with the controls when the form scales them.</summary>
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each shape In Shapes
+                shape.Scale(factor)
+            Next
+        End Sub
+
         Private Sub DrawShapes(sender As Object, e As PaintEventArgs)
             e.Graphics.TranslateTransform(Left, Top)
             For Each shape In Shapes
@@ -40,6 +48,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Public Property Visible As Boolean = True
 
         Friend MustOverride Sub Draw(graphics As Graphics)
+        Friend MustOverride Sub Scale(factor As SizeF)
     End Class
 
     Public Class LineShape
@@ -54,6 +63,13 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Using pen As New Pen(BorderColor)
                 graphics.DrawLine(pen, X1, Y1, X2, Y2)
             End Using
+        End Sub
+
+        Friend Overrides Sub Scale(factor As SizeF)
+            X1 = CInt(X1 * factor.Width)
+            X2 = CInt(X2 * factor.Width)
+            Y1 = CInt(Y1 * factor.Height)
+            Y2 = CInt(Y2 * factor.Height)
         End Sub
     End Class
 

@@ -31,12 +31,18 @@ Public Class SignInTests
     End Sub
 
     <Fact>
-    Public Sub StudentSignsInToThePanel()
+    Public Sub StudentSignsInToThePanelAndLogsOutToEmptyBoxes()
         Dim id = NewId()
         Register(id)
         Assert.Empty(SignIn(id, "pw1"))
         Assert.NotNull(Shown(Of student_panel)())
         Assert.Null(Shown(Of studentForm)())
+        Click(Shown(Of student_panel)(), "logoutBtn")
+        Assert.Empty(SignIn(id, "pw1"))
+        Click(Shown(Of student_panel)(), "logoutBtn")
+        Dim form = Shown(Of studentForm)()
+        Assert.Equal("", Find(Of TextBox)(form, "idTxt").Text)
+        Assert.Equal("", Find(Of TextBox)(form, "passwordTxt").Text)
     End Sub
 
     <Fact>

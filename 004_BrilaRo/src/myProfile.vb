@@ -68,6 +68,10 @@ Public Class myProfile
         establishedConnection()
         loadInfo()
         loadProfileImage()
+        ' Under Mono, labels beside an empty one can stay stacked behind GroupBox3; raise them.
+        For Each valueLabel In Controls.OfType(Of Label)().ToList()
+            valueLabel.BringToFront()
+        Next
     End Sub
 
     Private Sub backBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles backBtn.Click

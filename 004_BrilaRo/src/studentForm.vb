@@ -21,6 +21,9 @@ Public Class studentForm
                 Dim status As String = rs.GetString("status")
                 conn.Close()
                 Me.Hide()
+                ' Cleared so that the form shown again at Logout holds no one's ID or password.
+                idTxt.Text = ""
+                passwordTxt.Text = ""
                 ' An alumnus gets the profile; its Back returns here because of the status.
                 If status = "Alumni" Then
                     Dim form As New myProfile

@@ -27,7 +27,7 @@ Public Class student_panel
 
     ''' <summary>
     ''' Logout only hides this panel and shows the existing studentForm rather than a new one, so
-    ''' the sign-in screen keeps whatever state it already had.
+    ''' the sign-in screen keeps its state; it emptied its boxes when the sign-in succeeded.
     ''' </summary>
     Private Sub logoutBtn_Click(sender As System.Object, e As System.EventArgs) Handles logoutBtn.Click
         Me.Hide()

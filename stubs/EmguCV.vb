@@ -4,7 +4,12 @@
 Namespace Emgu.CV
 
     Public Class Capture
+        Implements IDisposable
         Private frameNumber As Integer
+
+        ''' <summary>No device is held: the frames are drawn.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
         Public Function QueryFrame() As [Structure].Frame
             frameNumber += 1

@@ -43,7 +43,7 @@ Public Class ProfileTests
     End Sub
 
     <Fact>
-    Public Sub UpdateRefusesABadCellNumberOrEmail()
+    Public Sub UpdateRefusesABadCellNumberEmailOrTooLongName()
         Dim id = SignedInStudent()
         Dim form = OpenUpdate(id)
         Find(Of TextBox)(form, "fnametxt").Text = "Changed"
@@ -53,6 +53,11 @@ Public Class ProfileTests
         Find(Of TextBox)(form, "emailTxt").Text = "ana@nowhere"
         Assert.Equal({"Email is not Valid"}, Click(form, "saveBtn"))
         Assert.Equal("Ana", Student(id)("firstname"))
+        Find(Of TextBox)(form, "emailTxt").Text = "ana@example.com"
+        Find(Of TextBox)(form, "fnametxt").Text = New String("x"c, 300)
+        For Each attempt In {1, 2}
+            Assert.StartsWith("Data too long", Click(form, "saveBtn").Single())
+        Next
         Assert.Equal(0, Query("SELECT id FROM pictures WHERE id = @p0", id).Rows.Count)
         Click(form, "cancelBtn")
         Assert.NotNull(Shown(Of myProfile)())
@@ -72,6 +77,7 @@ Public Class ProfileTests
         Dim first = view.Image
         Pump(200)
         Assert.NotSame(first, view.Image)
+        Assert.Throws(Of ArgumentException)(Function() first.Width)
         Click(camera, "captureBtn")
         Dim frozen = view.Image
         Pump(200)
@@ -101,7 +107,11 @@ Public Class ProfileTests
         Dim photo = Find(Of PictureBox)(form, "profilePicture").Image
         Click(form, "cameraBtn")
         Pump(100)
-        Click(Shown(Of entryCamera)(), "cancelBtn")
+        Dim camera = Shown(Of entryCamera)()
+        Click(camera, "cancelBtn")
+        Dim lastFrame = Find(Of PictureBox)(camera, "cameraPicture").Image
+        Pump(100)
+        Assert.Same(lastFrame, Find(Of PictureBox)(camera, "cameraPicture").Image)
         form = Shown(Of updateStudentInfo)()
         Assert.Same(photo, Find(Of PictureBox)(form, "profilePicture").Image)
         Assert.Equal("Panay", Find(Of TextBox)(form, "provinceTxt").Text)

@@ -106,7 +106,10 @@ Public Class RecordsTests
 
     <Fact>
     Public Sub ReferenceIsAddedListedSelectedAndDeleted()
+        Dim others = NewId()
+        Query("INSERT INTO `references` (id, name) VALUES ('someone else', @p0)", others)
         Open(Of References)("referencesPanel")
+        Assert.DoesNotContain(others, String.Join(",", Rows(Shown(Of References)(), "referencesTable")))
         Dim name = NewId()
         Assert.Equal({"Reference added successfully"}, Click(FillReference(name), "addBtn"))
         Dim list = Shown(Of References)()

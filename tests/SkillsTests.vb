@@ -34,9 +34,13 @@ Public Class SkillsTests
         ClickRow(form, "skillsTable", "SQL")
         Assert.Equal("1", Find(Of TextBox)(form, "yearOfExperienceSkillTxt").Text)
         Assert.Equal("2", Checked(form, "skillPro"))
+        Find(Of TextBox)(form, "languageTxt").Text = "Filipino"
+        Click(form, "addLanguageBtn")
+        ClickRow(form, "languagesTable", "Filipino")
         Assert.Equal({"Are you sure you want to delete this item?", "Item has been deleted successfully"},
                      Click(form, "deleteSkillBtn", DialogResult.Yes))
         Assert.Equal({"VB|3|4"}, Rows(form, "skillsTable"))
+        Assert.Equal({"Filipino|0|0"}, Rows(form, "languagesTable"))
         Click(form, "cancelBtn")
         Assert.NotNull(Shown(Of student_panel)())
     End Sub

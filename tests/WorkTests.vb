@@ -40,7 +40,7 @@ Public Class WorkTests
     End Function
 
     Private Shared Function Entry(student As String) As DataRow
-        Return Query("SELECT * FROM portfolio WHERE portfolio_id = @p0", student).Rows.Cast(Of DataRow).Single()
+        Return Query("SELECT * FROM portfolio WHERE id = @p0", student).Rows.Cast(Of DataRow).Single()
     End Function
 
     Private Shared Function Logs(student As String) As String()
@@ -87,6 +87,42 @@ Public Class WorkTests
     End Sub
 
     <Fact>
+    Public Sub AddEntryWithATooLongTitleSavesNothingAndTheNextSaveWorks()
+        Dim student = OpenWork()
+        Click(Shown(Of myWork)(), "addEntryBtn")
+        Dim form = Shown(Of addEntry)()
+        Fill(form, New String("x"c, 300), "Long")
+        Assert.StartsWith("Data too long", Click(form, "saveBtn").Single())
+        Assert.Empty(Logs(student))
+        Fill(form, "Short", "Long")
+        Assert.Equal({"Short entry has been successfully added"}, Click(form, "saveBtn"))
+        Assert.Equal("Short", Entry(student)("title"))
+    End Sub
+
+    <Fact>
+    Public Sub EachEntryIsUpdatedAndDeletedAloneAndPicturesStayWithTheirStudent()
+        Dim other = OpenWorkWithPoster()
+        Click(Shown(Of myWork)(), "backBtn")
+        Click(Shown(Of student_panel)(), "logoutBtn")
+        Dim student = OpenWork()
+        AddEntry("Poster", New Size(40, 10))
+        AddEntry("Flyer", New Size(20, 20))
+        Assert.Equal(New Size(30, 20), StoredSize(Entry(other)("picture")))
+        Dim work = Shown(Of myWork)()
+        ClickOn(Pictures(work)(1))
+        Click(work, "updateBtn")
+        Dim form = Shown(Of updateEntry)()
+        Assert.Equal("Flyer", Find(Of TextBox)(form, "titleTxt").Text)
+        Find(Of TextBox)(form, "titleTxt").Text = "Leaflet"
+        Click(form, "updateEntryBtn")
+        work = Shown(Of myWork)()
+        ClickOn(Pictures(work)(1))
+        Click(work, "deleteEntryBtn", DialogResult.Yes)
+        Assert.Equal("Poster", Entry(student)("title"))
+        Assert.Equal(New Size(40, 10), Pictures(work).Single().Image.Size)
+    End Sub
+
+    <Fact>
     Public Sub ViewEntryShowsTheStoredEntry()
         Dim student = OpenWorkWithPoster()
         Dim work = Shown(Of myWork)()
@@ -128,7 +164,7 @@ Public Class WorkTests
         Assert.Equal({"Are you sure do you want to delete this entry?", "Entry has been successfully deleted"},
                      Click(work, "deleteEntryBtn", DialogResult.Yes))
         Assert.Empty(Pictures(work))
-        Assert.Equal(0, Query("SELECT title FROM portfolio WHERE portfolio_id = @p0", student).Rows.Count)
+        Assert.Equal(0, Query("SELECT title FROM portfolio WHERE id = @p0", student).Rows.Count)
         Assert.Contains("Ana deleted an entry.", Logs(student))
     End Sub
 
@@ -164,7 +200,7 @@ Public Class WorkTests
         Click(Shown(Of updateEntry)(), "startCameraBtn")
         Click(Shown(Of entryCamera)(), "cancelBtn")
         Dim form = Shown(Of updateEntry)()
-        Assert.Equal(student, form.itemClicked)
+        Assert.Equal(CStr(Entry(student)("portfolio_id")), form.itemClicked)
         Assert.Equal("Poster", Find(Of TextBox)(form, "titleTxt").Text)
 
         Find(Of TextBox)(form, "titleTxt").Text = "Edited"

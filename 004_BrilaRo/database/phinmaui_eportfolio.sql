@@ -45,10 +45,10 @@ CREATE TABLE IF NOT EXISTS languages (
   spoken_proficiency VARCHAR(255) NOT NULL DEFAULT ''
 );
 
--- portfolio_id holds the student's id; id repeats it for the duplicate check of a new entry.
+-- portfolio_id is the entry's own key; id holds the student's id, as in the other tables.
 CREATE TABLE IF NOT EXISTS portfolio (
-  portfolio_id VARCHAR(255) NOT NULL,
-  id VARCHAR(255) AS (portfolio_id) VIRTUAL,
+  portfolio_id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  id VARCHAR(255) NOT NULL,
   title VARCHAR(255) NOT NULL DEFAULT '',
   description TEXT NOT NULL DEFAULT '',
   category VARCHAR(255) NOT NULL DEFAULT '',

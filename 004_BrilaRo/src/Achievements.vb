@@ -35,6 +35,7 @@ Public Class Achievements
             conn.Close()
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
 
@@ -79,6 +80,7 @@ Public Class Achievements
                 clearFields()
 
             Catch ex As Exception
+                conn.Close()
                 MessageBox.Show(ex.Message)
             End Try
 
@@ -116,6 +118,7 @@ Public Class Achievements
             End If
 
         Catch ex As Exception
+            conn.Close()
 
             MessageBox.Show(ex.Message)
 
@@ -205,6 +208,7 @@ Public Class Achievements
                     itemClicked = ""
 
                 Catch ex As Exception
+                    conn.Close()
                     MessageBox.Show(ex.Message)
                 End Try
             ElseIf msgAns = 7 Then

@@ -29,6 +29,7 @@ Public Class AddReference
                 Me.Hide()
                 referenceFrm.Show()
             Catch ex As Exception
+                conn.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If

@@ -35,6 +35,7 @@ Public Class Certifications
             End If
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -62,6 +63,7 @@ Public Class Certifications
             End While
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -94,6 +96,7 @@ Public Class Certifications
                 loadCertificates()
 
             Catch ex As Exception
+                conn.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If
@@ -158,6 +161,7 @@ Public Class Certifications
                 ' Resetting this makes a second delete require a new selection.
                 itemClicked = ""
             Catch ex As Exception
+                conn.Close()
                 MessageBox.Show(ex.Message)
             End Try
 

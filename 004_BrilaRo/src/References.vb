@@ -6,9 +6,10 @@ Public Class References
         Try
 
             conn.Open()
-            Dim sql As String = "SELECT `name`, `relationship`, `company`, `position`, `phone`, `email` FROM `references`"
+            Dim sql As String = "SELECT `name`, `relationship`, `company`, `position`, `phone`, `email` FROM `references` WHERE id=@id"
 
             pst = New MySqlCommand(sql, conn)
+            pst.Parameters.AddWithValue("@id", studentIdIn)
             rs = pst.ExecuteReader
 
             referencesTable.ClearSelection()
@@ -23,6 +24,7 @@ Public Class References
 
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -72,6 +74,7 @@ Public Class References
                     itemClicked = ""
 
                 Catch ex As Exception
+                    conn.Close()
                     MessageBox.Show(ex.Message)
                 End Try
             ElseIf result = vbNo Then

@@ -26,6 +26,7 @@ Public Class Seminars
 
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -51,6 +52,7 @@ Public Class Seminars
                 loadSeminars()
                 MessageBox.Show("Seminar has been added successfully", "Added", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
+                conn.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If
@@ -80,6 +82,7 @@ Public Class Seminars
             End If
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -136,6 +139,7 @@ Public Class Seminars
                     ' This is reset so that another delete needs a new row selected.
                     itemClicked = ""
                 Catch ex As Exception
+                    conn.Close()
                     MessageBox.Show(ex.Message)
                 End Try
             End If

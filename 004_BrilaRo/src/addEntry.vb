@@ -52,6 +52,7 @@ Public Class addEntry
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
 
@@ -62,16 +63,17 @@ Public Class addEntry
         ' Saves whatever the picture box shows as JPEG, which is the designer's default image if
         ' no file was chosen.
         entryPicture.Image.Save(memStream, Imaging.ImageFormat.Jpeg)
-        Dim imageData As Byte() = memStream.GetBuffer
+        Dim imageData As Byte() = memStream.ToArray
 
         Try
             conn.Open()
-            Dim sql As String = "UPDATE portfolio SET picture = @Photo where title  = @title and description = @description"
+            Dim sql As String = "UPDATE portfolio SET picture = @Photo where title  = @title and description = @description and id = @id"
             pst = New MySqlCommand(sql, conn)
 
             pst.Parameters.AddWithValue("@Photo", imageData)
             pst.Parameters.AddWithValue("@title", titleTxt.Text)
             pst.Parameters.AddWithValue("@description", descriptionTxt.Text)
+            pst.Parameters.AddWithValue("@id", studentIdIn)
             pst.ExecuteReader()
             conn.Close()
 
@@ -98,6 +100,7 @@ Public Class addEntry
 
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
 
@@ -109,9 +112,9 @@ Public Class addEntry
             conn.Open()
             Dim desc As String = descriptionTxt.Text
 
-            Dim registrationQuery As String = "INSERT INTO portfolio (portfolio_id,title,description,category,published,publishedby,skill) VALUES (@portfolio_id , @title,@description,@category , @published , @publishedby , @skill)"
+            Dim registrationQuery As String = "INSERT INTO portfolio (id,title,description,category,published,publishedby,skill) VALUES (@id , @title,@description,@category , @published , @publishedby , @skill)"
             pst = New MySqlCommand(registrationQuery, conn)
-            pst.Parameters.AddWithValue("@portfolio_id", studentIdIn)
+            pst.Parameters.AddWithValue("@id", studentIdIn)
             pst.Parameters.AddWithValue("@title", titleTxt.Text)
             pst.Parameters.AddWithValue("@description", desc)
             pst.Parameters.AddWithValue("@category", categoryCombo.Text)
@@ -124,7 +127,9 @@ Public Class addEntry
 
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
+            ' The caller shows the error and closes the connection, and saves no picture or log
+            ' for an entry that was not stored.
+            Throw
         End Try
     End Sub
 
@@ -162,6 +167,7 @@ Public Class addEntry
                     updatePictureBaseOnEntryInserted()
                 End If
             Catch ex As Exception
+                conn.Close()
                 MessageBox.Show(ex.Message)
 
             End Try
@@ -183,6 +189,7 @@ Public Class addEntry
             conn.Close()
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
 
         End Try

@@ -2,11 +2,12 @@ Partial Public Class entryCamera
     ''' <summary>
     ''' Selects where Done and Cancel return to: "myProfile", "myWork" or "UpdateEntry". It must be
     ''' set before the form is shown. Any other value, including the default "", makes both buttons
-    ''' do nothing.
+    ''' only stop the camera.
     ''' </summary>
     Public entryCameraOrUpdateProfilePicture As String = ""
     ''' <summary>
-    ''' The capture device opens when the form is constructed, before Load runs.
+    ''' The capture device opens when the form is constructed, before Load runs, and is released
+    ''' by Done or Cancel, after which this form is not shown again.
     ''' </summary>
     Dim cap As Emgu.CV.Capture = New Emgu.CV.Capture
     Public firstname As String
@@ -58,8 +59,10 @@ Partial Public Class entryCamera
 
     Private Sub cameratimer_Tick(sender As Object, e As EventArgs) Handles cameratimer.Tick
         ' The timer is enabled in the designer with a 1 ms interval, so it pulls a new frame on
-        ' every tick and overwrites the shown image.
+        ' every tick, replaces the shown image and releases the one before.
+        Dim previousFrame = cameraPicture.Image
         cameraPicture.Image = cap.QueryFrame().ToBitmap()
+        If previousFrame IsNot Nothing Then previousFrame.Dispose()
     End Sub
 
     Private Sub captureBtn_Click(sender As Object, e As EventArgs) Handles captureBtn.Click
@@ -73,6 +76,8 @@ Partial Public Class entryCamera
     End Sub
 
     Private Sub cancelBtn_Click(sender As Object, e As EventArgs) Handles cancelBtn.Click
+        cameratimer.Stop()
+        cap.Dispose()
         If entryCameraOrUpdateProfilePicture = "myProfile" Then
             Dim updateStudentInfoCamera As updateStudentInfo = New updateStudentInfo
             updateStudentInfoCamera.firstname = firstname
@@ -89,8 +94,6 @@ Partial Public Class entryCamera
             handOnProfile(updateStudentInfoCamera)
             ' Cancel hands back whatever temporaryPicture holds, not the camera frame.
             updateStudentInfoCamera.profilePicture.Image = temporaryPicture.Image
-            ' Hide keeps this form and its capture alive. If Capture was not pressed, the timer
-            ' keeps ticking.
             Me.Hide()
             updateStudentInfoCamera.Show()
 
@@ -108,6 +111,8 @@ Partial Public Class entryCamera
     End Sub
 
     Private Sub saveBtn_Click(sender As Object, e As EventArgs) Handles saveBtn.Click
+        cameratimer.Stop()
+        cap.Dispose()
         If entryCameraOrUpdateProfilePicture = "myProfile" Then
             Dim updateStudentInfoCamera As updateStudentInfo = New updateStudentInfo
             updateStudentInfoCamera.firstname = firstname

@@ -40,6 +40,7 @@ Public Class entryPreview
 
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub

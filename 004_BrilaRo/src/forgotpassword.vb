@@ -35,8 +35,8 @@ Public Class forgotpassword
                     e.Subject = "ZALLAREX UI Career Center"
                     e.IsBodyHtml = False
                     e.Body = "Hi, this is from ZALLAREX-UI Career Center, Your password is " + rs.GetString("password")
-                    SmtpServer.Send(e)
                     e.Headers.Add("Disposition-Notification-To", emailTxt.Text)
+                    SmtpServer.Send(e)
 
                     conn.Close()
                     MessageBox.Show("Your password has been sent to your email. see your email and comback again", "Password", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -54,6 +54,7 @@ Public Class forgotpassword
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub

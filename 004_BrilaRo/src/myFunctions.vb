@@ -15,9 +15,9 @@ Module myFunctions
 
     Sub establishedConnection()
         ' Replaces the shared connection with a new, unopened one; callers must open it
-        ' themselves.
+        ' themselves. The account comes from the setting ConnectionString.
         conn = New MySqlConnection()
-        conn.ConnectionString = "server=localhost;port=3306;username=root;password=;database=phinmaui_eportfolio"
+        conn.ConnectionString = My.Settings.ConnectionString
     End Sub
 
 End Module

@@ -22,6 +22,7 @@ Public Class myProfile
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub

@@ -31,6 +31,7 @@ Public Class myResume
             report.SetDataSource(data)
             CrystalReportViewer1.ReportSource = report
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub

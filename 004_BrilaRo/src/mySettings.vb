@@ -32,6 +32,7 @@ Public Class mySettings
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -75,6 +76,7 @@ Public Class mySettings
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -113,6 +115,7 @@ Public Class mySettings
                         loadCurrentEmail()
                         MessageBox.Show("Email has been updated successfully", "Update", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Catch ex As Exception
+                        conn.Close()
                         MessageBox.Show(ex.Message)
                     End Try
                 ElseIf MsgBox = MsgBoxResult.No Then

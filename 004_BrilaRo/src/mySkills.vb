@@ -5,8 +5,8 @@
 Public Class mySkills
 #Region "Variables"
     ''' <summary>
-    ''' Holds the name from the last clicked row of either grid. Both delete buttons use this value
-    ''' as the key, not the text boxes.
+    ''' Hold the name from the last clicked row of the languages grid and of the skills grid. Each
+    ''' delete button uses its own as the key, not the text boxes.
     ''' </summary>
     Private itemClicked As String = ""
     Private skillClicked As String
@@ -69,6 +69,7 @@ Public Class mySkills
             conn.Close()
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -125,6 +126,7 @@ Public Class mySkills
                 MessageBox.Show("Skill has been added successfully", "Added", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 clearFields()
             Catch ex As Exception
+                conn.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If
@@ -154,6 +156,7 @@ Public Class mySkills
                 insertSkill()
             End If
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -275,6 +278,7 @@ Public Class mySkills
                 MessageBox.Show("Language has been added successfully", "Added", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 clearFieldsForLanguage()
             Catch ex As Exception
+                conn.Close()
                 MessageBox.Show(ex.Message)
             End Try
         End If
@@ -299,6 +303,7 @@ Public Class mySkills
                 insertLanguage()
             End If
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -321,6 +326,7 @@ Public Class mySkills
             conn.Close()
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -421,7 +427,7 @@ Public Class mySkills
         Dim proficiency As Integer
         For i = 0 To skillsTable.Rows.Count - 1
             If i = e.RowIndex Then
-                itemClicked = skillsTable.Rows(i).Cells(0).Value.ToString
+                skillClicked = skillsTable.Rows(i).Cells(0).Value.ToString
                 skillTxt.Text = skillsTable.Rows(i).Cells(0).Value.ToString
                 yearOfExperienceSkillTxt.Text = skillsTable.Rows(i).Cells(1).Value.ToString
                 proficiency = CInt(skillsTable.Rows(i).Cells(2).Value.ToString)
@@ -462,10 +468,10 @@ Public Class mySkills
     End Sub
 
     ''' <summary>
-    ''' The guard and the delete both use itemClicked, the row clicked last.
+    ''' The guard and the delete both use skillClicked, the skill row clicked last.
     ''' </summary>
     Private Sub deleteSkillBtn_Click(sender As System.Object, e As System.EventArgs) Handles deleteSkillBtn.Click
-        If itemClicked = "" Then
+        If skillClicked = "" Then
             MessageBox.Show("Please select an item to delete", "Delete", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             Dim ans As Integer
@@ -477,7 +483,7 @@ Public Class mySkills
                     ' name is removed.
                     Dim qstat As String = "DELETE FROM skills_list WHERE skill=@skill AND id=@id"
                     pst = New MySql.Data.MySqlClient.MySqlCommand(qstat, conn)
-                    pst.Parameters.AddWithValue("@skill", itemClicked)
+                    pst.Parameters.AddWithValue("@skill", skillClicked)
                     pst.Parameters.AddWithValue("@id", studentIdIn)
                     pst.ExecuteReader()
                     conn.Close()
@@ -485,8 +491,9 @@ Public Class mySkills
                     MessageBox.Show("Item has been deleted successfully", "Deleted", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     clearFields()
                     ' Reset so that a later delete does not reuse the removed name.
-                    itemClicked = ""
+                    skillClicked = ""
                 Catch ex As Exception
+                    conn.Close()
                     MessageBox.Show(ex.Message)
                 End Try
             ElseIf ans = DialogResult.No Then
@@ -497,7 +504,7 @@ Public Class mySkills
 
 #Region "Select a row event"
     ''' <summary>
-    ''' Works like skillsTable_CellClick and overwrites the same itemClicked field.
+    ''' Works like skillsTable_CellClick, keeping the language in itemClicked.
     ''' </summary>
     Private Sub languagesTable_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles languagesTable.CellClick
         Dim writprof, sproficiency As Integer
@@ -596,6 +603,7 @@ Public Class mySkills
                     clearFieldsForLanguage()
                     itemClicked = ""
                 Catch ex As Exception
+                    conn.Close()
                     MessageBox.Show(ex.Message)
                 End Try
             ElseIf ans = DialogResult.No Then

@@ -18,9 +18,9 @@ Public Class myWork
         workFlowLayoutPanel.Controls.Clear()
         Try
             conn.Open()
-            Dim searchEntry As String = "SELECT * FROM portfolio WHERE portfolio_id = @portfolioId"
+            Dim searchEntry As String = "SELECT * FROM portfolio WHERE id = @id"
             pst = New MySqlCommand(searchEntry, conn)
-            pst.Parameters.AddWithValue("@portfolioId", studentIdIn)
+            pst.Parameters.AddWithValue("@id", studentIdIn)
             rs = pst.ExecuteReader
             Dim images() As Byte
             Dim mstream As System.IO.MemoryStream
@@ -81,6 +81,7 @@ Public Class myWork
             End While
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -122,6 +123,7 @@ Public Class myWork
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -151,6 +153,7 @@ Public Class myWork
                     updateLogsForDeleteEntry()
                     itemClicked = ""
                 Catch ex As Exception
+                    conn.Close()
                     MessageBox.Show(ex.Message)
                 End Try
 
@@ -182,6 +185,7 @@ Public Class myWork
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub

@@ -37,6 +37,7 @@ Public Class studentForm
                 MessageBox.Show("Invalid ID or password", "Sign in", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub

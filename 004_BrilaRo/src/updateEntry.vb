@@ -24,6 +24,7 @@ Public Class updateEntry
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -69,6 +70,7 @@ Public Class updateEntry
             ' harmless.
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -77,7 +79,7 @@ Public Class updateEntry
         ' The picture is always re-encoded as JPEG, whatever format it was loaded from. This runs
         ' before the Try, so a failure here is not caught by this method's handler.
         entryImageUpdate.Image.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
-        Dim pic As Byte() = stream.GetBuffer
+        Dim pic As Byte() = stream.ToArray
 
         Try
             'updating portfolio items
@@ -100,6 +102,7 @@ Public Class updateEntry
             Me.Hide()
             frmMyWork.Show()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub

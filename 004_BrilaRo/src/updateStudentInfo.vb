@@ -69,6 +69,7 @@ Public Class updateStudentInfo
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
 
@@ -124,6 +125,7 @@ Public Class updateStudentInfo
             emailTxt.Text = email
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
 
@@ -151,6 +153,7 @@ Public Class updateStudentInfo
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
 
@@ -216,6 +219,7 @@ Public Class updateStudentInfo
             End If
 
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -225,7 +229,7 @@ Public Class updateStudentInfo
         ' chosen photo still gets that default stored.
         profilePicture.Image.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
 
-        Dim arrImage() As Byte = stream.GetBuffer
+        Dim arrImage() As Byte = stream.ToArray
 
         Try
             conn.Open()
@@ -244,7 +248,7 @@ Public Class updateStudentInfo
         Dim stream As New IO.MemoryStream
         profilePicture.Image.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
 
-        Dim arrImage() As Byte = stream.GetBuffer
+        Dim arrImage() As Byte = stream.ToArray
 
 
         Try
@@ -284,6 +288,7 @@ Public Class updateStudentInfo
             End If
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             MessageBox.Show(ex.Message)
         End Try
 

@@ -52,6 +52,15 @@ Namespace My
                 Return CType(Me("SmtpHost"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("server=localhost;port=3306;username=root;password=;database=phinmaui_eportfolio")> _
+        Public ReadOnly Property ConnectionString() As String
+            Get
+                Return CType(Me("ConnectionString"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -19,7 +19,7 @@ if ! mysqladmin -uroot -h127.0.0.1 ping >/dev/null 2>&1; then
   for _ in $(seq 60); do mysql -uroot -e 'SELECT 1' >/dev/null 2>&1 && break; sleep 1; done
   mysql -uroot -e "ALTER USER root@localhost IDENTIFIED VIA mysql_native_password USING PASSWORD('')"
 fi
-mysql -uroot -h127.0.0.1 < 004_BrilaRo/database/phinmaui_eportfolio.sql
+mysql -uroot -h127.0.0.1 < database/phinmaui_eportfolio.sql
 
 # The SMTP stand-in on this machine, with a certificate for localhost that Mono trusts; accounts
 # LOGIN:PASSWORD beside student@example.com:mailpass come from SMTP_ACCOUNTS.

@@ -39,8 +39,7 @@ namespace Main_E_Portfolio.My
             [System.Diagnostics.DebuggerHidden]
             get
             {
-                MyComputer instance = m_ComputerObjectProvider.GetInstance;
-                return instance;
+                return m_ComputerObjectProvider.GetInstance;
             }
         }
 
@@ -52,8 +51,7 @@ namespace Main_E_Portfolio.My
             [System.Diagnostics.DebuggerHidden]
             get
             {
-                MyApplication instance = m_AppObjectProvider.GetInstance;
-                return instance;
+                return m_AppObjectProvider.GetInstance;
             }
         }
 
@@ -65,8 +63,7 @@ namespace Main_E_Portfolio.My
             [System.Diagnostics.DebuggerHidden]
             get
             {
-                Microsoft.VisualBasic.ApplicationServices.User instance = m_UserObjectProvider.GetInstance;
-                return instance;
+                return m_UserObjectProvider.GetInstance;
             }
         }
 
@@ -78,8 +75,7 @@ namespace Main_E_Portfolio.My
             [System.Diagnostics.DebuggerHidden]
             get
             {
-                MyWebServices instance = m_MyWebServicesObjectProvider.GetInstance;
-                return instance;
+                return m_MyWebServicesObjectProvider.GetInstance;
             }
         }
 
@@ -93,50 +89,42 @@ namespace Main_E_Portfolio.My
             [System.Diagnostics.DebuggerHidden]
             public override bool Equals(object o)
             {
-                bool result = base.Equals(o);
-                return result;
+                return base.Equals(o);
             }
 
             [System.Diagnostics.DebuggerHidden]
             [EditorBrowsable(EditorBrowsableState.Never)]
             public override int GetHashCode()
             {
-                int result = base.GetHashCode();
-                return result;
+                return base.GetHashCode();
             }
 
             [System.Diagnostics.DebuggerHidden]
             [EditorBrowsable(EditorBrowsableState.Never)]
             internal new Type GetType()
             {
-                Type result = typeof(MyWebServices);
-                return result;
+                return typeof(MyWebServices);
             }
 
             [System.Diagnostics.DebuggerHidden]
             [EditorBrowsable(EditorBrowsableState.Never)]
             public override string ToString()
             {
-                string result = base.ToString();
-                return result;
+                return base.ToString();
             }
 
             [System.Diagnostics.DebuggerHidden]
             private static T Create__Instance__<T>(T instance) where T : new()
             {
-                T result;
-                if ((object)instance == null)
-                    result = new T();
-                else
-                    result = instance;
-                return result;
+                if (instance == null)
+                    return new T();
+                return instance;
             }
 
             [System.Diagnostics.DebuggerHidden]
             private void Dispose__Instance__<T>(ref T instance)
             {
-                ref T instance1 = ref instance;
-                instance1 = default(T);
+                instance = default(T);
             }
 
             [System.Diagnostics.DebuggerHidden]
@@ -156,15 +144,13 @@ namespace Main_E_Portfolio.My
                 [System.Diagnostics.DebuggerHidden]
                 get
                 {
-                    T result;
                     var instance = m_Context.Value;
                     if (instance == null)
                     {
                         instance = new T();
                         m_Context.Value = instance;
                     }
-                    result = instance;
-                    return result;
+                    return instance;
                 }
             }
 
@@ -186,14 +172,13 @@ namespace Main_E_Portfolio.My
     [EditorBrowsable(EditorBrowsableState.Advanced)]
     internal sealed class MySettings : System.Configuration.ApplicationSettingsBase
     {
-        static MySettings defaultInstance = ((MySettings)(Synchronized(new MySettings())));
+        static MySettings defaultInstance = (MySettings)Synchronized(new MySettings());
 
         public static MySettings Default
         {
             get
             {
-                MySettings instance = defaultInstance;
-                return instance;
+                return defaultInstance;
             }
         }
 
@@ -204,8 +189,7 @@ namespace Main_E_Portfolio.My
         {
             get
             {
-                string result = ((string)(this["servername"]));
-                return result;
+                return (string)this["servername"];
             }
             set
             {
@@ -220,8 +204,7 @@ namespace Main_E_Portfolio.My
         {
             get
             {
-                string result = ((string)(this["userid"]));
-                return result;
+                return (string)this["userid"];
             }
             set
             {
@@ -236,8 +219,7 @@ namespace Main_E_Portfolio.My
         {
             get
             {
-                string result = ((string)(this["password"]));
-                return result;
+                return (string)this["password"];
             }
             set
             {
@@ -252,8 +234,7 @@ namespace Main_E_Portfolio.My
         {
             get
             {
-                string result = ((string)(this["database"]));
-                return result;
+                return (string)this["database"];
             }
             set
             {
@@ -275,8 +256,7 @@ namespace Main_E_Portfolio.My
         {
             get
             {
-                MySettings result = MySettings.Default;
-                return result;
+                return MySettings.Default;
             }
         }
     }
@@ -363,8 +343,7 @@ namespace Main_E_Portfolio
 
         public virtual string GetCustomizedCacheKey(CrystalDecisions.Shared.RequestContext request)
         {
-            string key = null;
-            return key;
+            return null;
         }
 
         #endregion ICachedReport Members

@@ -25,7 +25,7 @@ Partial Class Certifications
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.certicateTxt = New System.Windows.Forms.TextBox()
+        Me.certificateTxt = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.yearTakenCombo = New System.Windows.Forms.ComboBox()
@@ -46,16 +46,16 @@ Partial Class Certifications
         Me.GroupBox2.SuspendLayout()
         Me.SuspendLayout()
         '
-        'certicateTxt
+        'certificateTxt
         '
-        Me.certicateTxt.Font = New System.Drawing.Font("Segoe UI Light", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.certicateTxt.Location = New System.Drawing.Point(866, 274)
-        Me.certicateTxt.MaxLength = 28
-        Me.certicateTxt.Multiline = True
-        Me.certicateTxt.Name = "certicateTxt"
-        Me.certicateTxt.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.certicateTxt.Size = New System.Drawing.Size(411, 97)
-        Me.certicateTxt.TabIndex = 98
+        Me.certificateTxt.Font = New System.Drawing.Font("Segoe UI Light", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.certificateTxt.Location = New System.Drawing.Point(866, 274)
+        Me.certificateTxt.MaxLength = 28
+        Me.certificateTxt.Multiline = True
+        Me.certificateTxt.Name = "certificateTxt"
+        Me.certificateTxt.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.certificateTxt.Size = New System.Drawing.Size(411, 97)
+        Me.certificateTxt.TabIndex = 98
         '
         'Label1
         '
@@ -256,7 +256,7 @@ Partial Class Certifications
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.yearTakenCombo)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.certicateTxt)
+        Me.Controls.Add(Me.certificateTxt)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.GroupBox1)
         Me.Name = "Certifications"
@@ -272,7 +272,7 @@ Partial Class Certifications
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents certicateTxt As System.Windows.Forms.TextBox
+    Friend WithEvents certificateTxt As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents yearTakenCombo As System.Windows.Forms.ComboBox

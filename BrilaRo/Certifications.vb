@@ -3,7 +3,7 @@ Imports MySql.Data.MySqlClient
 Public Class Certifications
 
     Private Sub clearFields()
-        certicateTxt.Text = ""
+        certificateTxt.Text = ""
         yearTakenCombo.Text = ""
     End Sub
 
@@ -19,7 +19,7 @@ Public Class Certifications
             q = "SELECT descriptions FROM certifications WHERE id= @id and descriptions = @descriptions"
             pst = New MySqlCommand(q, conn)
             pst.Parameters.AddWithValue("@id", studentIdIn)
-            pst.Parameters.AddWithValue("@descriptions", certicateTxt.Text)
+            pst.Parameters.AddWithValue("@descriptions", certificateTxt.Text)
             rs = pst.ExecuteReader
 
             If rs.Read Then
@@ -77,7 +77,7 @@ Public Class Certifications
 
     Private Sub insertCertificate()
         ' Only completely empty text is refused. Whitespace and any typed year are accepted.
-        If certicateTxt.Text = "" Or yearTakenCombo.Text = "" Then
+        If certificateTxt.Text = "" Or yearTakenCombo.Text = "" Then
             MessageBox.Show("Please fill up all the required fields", "Empty", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             Try
@@ -86,7 +86,7 @@ Public Class Certifications
                 q = "INSERT INTO certifications(id,descriptions,year_taken) VALUES (@id , @descriptions , @year_taken)"
                 pst = New MySqlCommand(q, conn)
                 pst.Parameters.AddWithValue("@id", studentIdIn)
-                pst.Parameters.AddWithValue("@descriptions", certicateTxt.Text)
+                pst.Parameters.AddWithValue("@descriptions", certificateTxt.Text)
                 pst.Parameters.AddWithValue("@year_taken", yearTakenCombo.Text)
                 pst.ExecuteReader()
 
@@ -127,7 +127,7 @@ Public Class Certifications
             If i = e.RowIndex Then
                 ' itemClicked holds the description the delete button will remove.
                 itemClicked = certificatesTable.Rows(i).Cells(0).Value.ToString
-                certicateTxt.Text = certificatesTable.Rows(i).Cells(0).Value.ToString
+                certificateTxt.Text = certificatesTable.Rows(i).Cells(0).Value.ToString
                 yearTakenCombo.Text = certificatesTable.Rows(i).Cells(1).Value.ToString
             End If
         Next
@@ -140,10 +140,10 @@ Public Class Certifications
             Exit Sub
         End If
 
-        Dim chowsing As Integer
-        chowsing = MessageBox.Show("Are you sure you want to delete this item?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        Dim answer As Integer
+        answer = MessageBox.Show("Are you sure you want to delete this item?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-        If chowsing = vbYes Then
+        If answer = vbYes Then
             Try
                 conn.Open()
                 Dim q As String
@@ -165,7 +165,7 @@ Public Class Certifications
                 MessageBox.Show(ex.Message)
             End Try
 
-        ElseIf chowsing = vbNo Then
+        ElseIf answer = vbNo Then
 
         End If
     End Sub

@@ -7,9 +7,9 @@ Public Class Seminars
     Private Sub loadSeminars()
         Try
             conn.Open()
-            Dim STR As String
-            STR = "SELECT descriptions , year_attended FROM seminars WHERE id=@id"
-            pst = New MySqlCommand(STR, conn)
+            Dim sql As String
+            sql = "SELECT descriptions , year_attended FROM seminars WHERE id=@id"
+            pst = New MySqlCommand(sql, conn)
             pst.Parameters.AddWithValue("@id", studentIdIn)
             rs = pst.ExecuteReader
 
@@ -40,9 +40,9 @@ Public Class Seminars
         Else
             Try
                 conn.Open()
-                Dim STR As String
-                STR = "INSERT INTO seminars (id,descriptions,year_attended) VALUES (@id, @descriptions, @year_attended)"
-                pst = New MySqlCommand(STR, conn)
+                Dim sql As String
+                sql = "INSERT INTO seminars (id,descriptions,year_attended) VALUES (@id, @descriptions, @year_attended)"
+                pst = New MySqlCommand(sql, conn)
                 pst.Parameters.AddWithValue("@id", studentIdIn)
                 pst.Parameters.AddWithValue("@descriptions", seminarTxt.Text)
                 pst.Parameters.AddWithValue("@year_attended", yearTakenCombo.Text)
@@ -64,9 +64,9 @@ Public Class Seminars
     Private Sub checkIfSeminarExist()
         Try
             conn.Open()
-            Dim STR As String
-            STR = "SELECT descriptions FROM seminars WHERE id = @id AND descriptions = @descriptions"
-            pst = New MySqlCommand(STR, conn)
+            Dim sql As String
+            sql = "SELECT descriptions FROM seminars WHERE id = @id AND descriptions = @descriptions"
+            pst = New MySqlCommand(sql, conn)
             pst.Parameters.AddWithValue("@id", studentIdIn)
             pst.Parameters.AddWithValue("@descriptions", seminarTxt.Text)
             rs = pst.ExecuteReader
@@ -125,10 +125,10 @@ Public Class Seminars
             If result = DialogResult.Yes Then
                 Try
                     conn.Open()
-                    Dim STR As String
+                    Dim sql As String
                     ' This removes every row for this student with that description.
-                    STR = "DELETE FROM seminars WHERE descriptions=@descriptions AND id=@id"
-                    pst = New MySqlCommand(STR, conn)
+                    sql = "DELETE FROM seminars WHERE descriptions=@descriptions AND id=@id"
+                    pst = New MySqlCommand(sql, conn)
                     pst.Parameters.AddWithValue("@descriptions", itemClicked)
                     pst.Parameters.AddWithValue("@id", studentIdIn)
                     pst.ExecuteReader()

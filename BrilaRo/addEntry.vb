@@ -18,8 +18,8 @@ Public Class addEntry
     Private Sub updateLogsForAddEntry()
         Try
             conn.Open()
-            Dim str2 As String = "SELECT id , firstname , lastname FROM student_basic_info WHERE id = @id"
-            pst = New MySqlCommand(str2, conn)
+            Dim selectQuery As String = "SELECT id , firstname , lastname FROM student_basic_info WHERE id = @id"
+            pst = New MySqlCommand(selectQuery, conn)
             pst.Parameters.AddWithValue("@id", studentIdIn)
             rs = pst.ExecuteReader
             If rs.Read Then
@@ -33,8 +33,8 @@ Public Class addEntry
 
                 Try
                     conn.Open()
-                    Dim str3 As String = "INSERT INTO student_logs_update (id,firstname,lastname,details,date_updated) VALUES (@id , @firstname , @lastname , @details , @date_updated)"
-                    pst = New MySqlCommand(str3, conn)
+                    Dim insertQuery As String = "INSERT INTO student_logs_update (id,firstname,lastname,details,date_updated) VALUES (@id , @firstname , @lastname , @details , @date_updated)"
+                    pst = New MySqlCommand(insertQuery, conn)
                     pst.Parameters.AddWithValue("@id", DBId)
                     pst.Parameters.AddWithValue("@firstname", DBName)
                     pst.Parameters.AddWithValue("@lastname", DBLName)
@@ -112,8 +112,8 @@ Public Class addEntry
             conn.Open()
             Dim desc As String = descriptionTxt.Text
 
-            Dim registrationQuery As String = "INSERT INTO portfolio (id,title,description,category,published,publishedby,skill) VALUES (@id , @title,@description,@category , @published , @publishedby , @skill)"
-            pst = New MySqlCommand(registrationQuery, conn)
+            Dim insertQuery As String = "INSERT INTO portfolio (id,title,description,category,published,publishedby,skill) VALUES (@id , @title,@description,@category , @published , @publishedby , @skill)"
+            pst = New MySqlCommand(insertQuery, conn)
             pst.Parameters.AddWithValue("@id", studentIdIn)
             pst.Parameters.AddWithValue("@title", titleTxt.Text)
             pst.Parameters.AddWithValue("@description", desc)

@@ -12,7 +12,7 @@ Public Class mySettings
         End Try
     End Sub
 
-    Private Sub begginChangingThePassword()
+    Private Sub beginChangingThePassword()
         checkIfTheFieldIsEmpty()
     End Sub
 
@@ -87,7 +87,7 @@ Public Class mySettings
     End Sub
 
     Private Sub changeBtn_Click(sender As System.Object, e As System.EventArgs) Handles changeBtn.Click
-        begginChangingThePassword()
+        beginChangingThePassword()
     End Sub
 
     Private Sub logoutBtn_Click(sender As System.Object, e As System.EventArgs) Handles logoutBtn.Click
@@ -101,8 +101,8 @@ Public Class mySettings
             MessageBox.Show("Please fill up all the required fields to update", "Empty", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             If newEmailTxt.Text = confirmNewEmailTxt.Text Then
-                Dim MsgBox As Microsoft.VisualBasic.MsgBoxResult = MessageBox.Show("Are you sure you want to update this email", "Email", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                If MsgBox = MsgBoxResult.Yes Then
+                Dim answer As Microsoft.VisualBasic.MsgBoxResult = MessageBox.Show("Are you sure you want to update this email", "Email", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                If answer = MsgBoxResult.Yes Then
                     Try
                         conn.Open()
                         Dim query As String = "UPDATE student_basic_info SET email = @newEmail WHERE id = @id and email = @currentEmail"
@@ -118,7 +118,7 @@ Public Class mySettings
                         conn.Close()
                         MessageBox.Show(ex.Message)
                     End Try
-                ElseIf MsgBox = MsgBoxResult.No Then
+                ElseIf answer = MsgBoxResult.No Then
 
                 End If
             Else

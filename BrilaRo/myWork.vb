@@ -31,8 +31,8 @@ Public Class myWork
                 images = rs("picture")
                 mstream = New System.IO.MemoryStream(images)
 
-                Dim pnlovenko As New Panel
-                With pnlovenko
+                Dim entryPanel As New Panel
+                With entryPanel
                     .Location = New Point(3, 3)
                     ' Each panel, picture and button takes portfolio_id as its Name, and the click
                     ' handlers read Name back as the entry key. Changing this breaks selecting,
@@ -75,9 +75,9 @@ Public Class myWork
 
                 ' The FlowLayoutPanel places its children itself, so the panel's Location of (3,3)
                 ' has no effect.
-                workFlowLayoutPanel.Controls.Add(pnlovenko)
-                pnlovenko.Controls.Add(pictureadd)
-                pnlovenko.Controls.Add(viewEntry)
+                workFlowLayoutPanel.Controls.Add(entryPanel)
+                entryPanel.Controls.Add(pictureadd)
+                entryPanel.Controls.Add(viewEntry)
             End While
             conn.Close()
         Catch ex As Exception
@@ -135,9 +135,9 @@ Public Class myWork
         If itemClicked = "" Then
             MessageBox.Show(Me, "Please click a picture entry to delete", "No selected", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
-            Dim resulta As Integer = MessageBox.Show(Me, "Are you sure do you want to delete this entry?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            Dim answer As Integer = MessageBox.Show(Me, "Are you sure do you want to delete this entry?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-            If resulta = DialogResult.Yes Then
+            If answer = DialogResult.Yes Then
                 Try
                     conn.Open()
                     Dim deleteQuery As String = "DELETE FROM portfolio WHERE portfolio_id = @portfolioId"
@@ -157,7 +157,7 @@ Public Class myWork
                     MessageBox.Show(ex.Message)
                 End Try
 
-            ElseIf resulta = DialogResult.No Then
+            ElseIf answer = DialogResult.No Then
 
             End If
         End If

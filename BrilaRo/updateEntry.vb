@@ -35,7 +35,7 @@ Public Class updateEntry
             Dim studentLname As String
             Dim description As String
             Dim query As String
-            Dim query1 As String
+            Dim insertQuery As String
             conn.Open()
             query = "SELECT id , firstname , lastname FROM student_basic_info WHERE id = @id"
             pst = New MySqlCommand(query, conn)
@@ -51,8 +51,8 @@ Public Class updateEntry
                 conn.Close()
                 Try
                     conn.Open()
-                    query1 = "INSERT INTO student_logs_update (id,firstname,lastname,details,date_updated) VALUES (@id , @firstname , @lastname , @details , @date_updated)"
-                    pst = New MySqlCommand(query1, conn)
+                    insertQuery = "INSERT INTO student_logs_update (id,firstname,lastname,details,date_updated) VALUES (@id , @firstname , @lastname , @details , @date_updated)"
+                    pst = New MySqlCommand(insertQuery, conn)
                     pst.Parameters.AddWithValue("@id", studentId)
                     pst.Parameters.AddWithValue("@firstname", studentFname)
                     pst.Parameters.AddWithValue("@lastname", studentLname)

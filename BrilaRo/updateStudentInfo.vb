@@ -223,7 +223,7 @@ Public Class updateStudentInfo
             MessageBox.Show(ex.Message)
         End Try
     End Sub
-    Private Sub insertPictureOfStundent()
+    Private Sub insertPictureOfStudent()
         Dim stream As New IO.MemoryStream
         ' Requires an image in the picture box. The designer sets a default, so a student with no
         ' chosen photo still gets that default stored.
@@ -244,7 +244,7 @@ Public Class updateStudentInfo
             MessageBox.Show(ex.Message)
         End Try
     End Sub
-    Private Sub updatePictureOfStundent()
+    Private Sub updatePictureOfStudent()
         Dim stream As New IO.MemoryStream
         profilePicture.Image.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
 
@@ -280,11 +280,11 @@ Public Class updateStudentInfo
             rs = pst.ExecuteReader
             If rs.Read Then
                 conn.Close()
-                updatePictureOfStundent()
+                updatePictureOfStudent()
 
             Else
                 conn.Close()
-                insertPictureOfStundent()
+                insertPictureOfStudent()
             End If
             conn.Close()
         Catch ex As Exception

@@ -50,12 +50,12 @@ Public Class RecordsTests
 
     <Fact>
     Public Sub CertificationIsAddedListedSelectedAndDeleted()
-        ListAddSelectDelete(Of Certifications)("certificationsPanel", "certicateTxt", "certificatesTable", "Certificate has been added successfully!")
+        ListAddSelectDelete(Of Certifications)("certificationsPanel", "certificateTxt", "certificatesTable", "Certificate has been added successfully!")
     End Sub
 
     <Fact>
     Public Sub CertificationRefusalsAndDigitsOnlyYear()
-        Dim form = Refusals(Of Certifications)("certificationsPanel", "certicateTxt", "certificatesTable", "Certificate already exist in the list")
+        Dim form = Refusals(Of Certifications)("certificationsPanel", "certificateTxt", "certificatesTable", "Certificate already exist in the list")
         Dim year = Find(Of ComboBox)(form, "yearTakenCombo")
         Dim press = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim letter As New KeyPressEventArgs("x"c), digit As New KeyPressEventArgs("7"c)
@@ -88,7 +88,7 @@ Public Class RecordsTests
     <Fact>
     Public Sub RowClickedInAnotherFormIsNoSelection()
         Dim certifications = Open(Of Certifications)("certificationsPanel")
-        Add(certifications, "certicateTxt", "Alpha", "2020")
+        Add(certifications, "certificateTxt", "Alpha", "2020")
         ClickRow(certifications, "certificatesTable", "Alpha")
         Click(certifications, "cancelBtn")
         Click(Shown(Of student_panel)(), "achievementsPanel")

@@ -183,9 +183,7 @@ Public Class Achievements
 
             msgAns = MessageBox.Show("Are you sure you want to delete this item?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-            ' 6 for yes, 7 for no
-
-            If msgAns = 6 Then
+            If msgAns = DialogResult.Yes Then
                 Try
                     conn.Open()
                     Dim sql As String
@@ -211,7 +209,7 @@ Public Class Achievements
                     conn.Close()
                     MessageBox.Show(ex.Message)
                 End Try
-            ElseIf msgAns = 7 Then
+            ElseIf msgAns = DialogResult.No Then
 
             End If
 

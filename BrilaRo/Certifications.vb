@@ -58,7 +58,7 @@ Public Class Certifications
 
             While rs.Read
                 With certificatesTable.Rows
-                    .Add(New Object() {(rs(0)), (rs(1))})
+                    .Add(New Object() {rs(0), rs(1)})
                 End With
             End While
             conn.Close()
@@ -123,7 +123,7 @@ Public Class Certifications
 
     Private Sub certificatesTable_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles certificatesTable.CellClick
         ' Only the row that the click names matches.
-        For i = 0 To certificatesTable.Rows.Count - 1 Step 1
+        For i = 0 To certificatesTable.Rows.Count - 1
             If i = e.RowIndex Then
                 ' itemClicked holds the description the delete button will remove.
                 itemClicked = certificatesTable.Rows(i).Cells(0).Value.ToString

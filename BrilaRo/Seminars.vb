@@ -105,15 +105,13 @@ Public Class Seminars
 
     Private Sub seminarsTable_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles seminarsTable.CellClick
         For i As Integer = 0 To seminarsTable.Rows.Count - 1
-            With seminarsTable
-                If i = e.RowIndex Then
-                    ' The delete uses this value, not the text box. Editing the description after
-                    ' clicking a row does not change which row is deleted.
-                    itemClicked = seminarsTable.Rows(i).Cells(0).Value.ToString
-                    seminarTxt.Text = seminarsTable.Rows(i).Cells(0).Value.ToString
-                    yearTakenCombo.Text = seminarsTable.Rows(i).Cells(1).Value.ToString
-                End If
-            End With
+            If i = e.RowIndex Then
+                ' The delete uses this value, not the text box. Editing the description after
+                ' clicking a row does not change which row is deleted.
+                itemClicked = seminarsTable.Rows(i).Cells(0).Value.ToString
+                seminarTxt.Text = seminarsTable.Rows(i).Cells(0).Value.ToString
+                yearTakenCombo.Text = seminarsTable.Rows(i).Cells(1).Value.ToString
+            End If
         Next
     End Sub
 

@@ -110,13 +110,12 @@ Public Class addEntry
     Private Sub insertEntry()
         Try
             conn.Open()
-            Dim desc As String = descriptionTxt.Text
 
             Dim insertQuery As String = "INSERT INTO portfolio (id,title,description,category,published,publishedby,skill) VALUES (@id , @title,@description,@category , @published , @publishedby , @skill)"
             pst = New MySqlCommand(insertQuery, conn)
             pst.Parameters.AddWithValue("@id", studentIdIn)
             pst.Parameters.AddWithValue("@title", titleTxt.Text)
-            pst.Parameters.AddWithValue("@description", desc)
+            pst.Parameters.AddWithValue("@description", descriptionTxt.Text)
             pst.Parameters.AddWithValue("@category", categoryCombo.Text)
             pst.Parameters.AddWithValue("@published", DateTime.Now.ToString())
             pst.Parameters.AddWithValue("@publishedby", publisher)

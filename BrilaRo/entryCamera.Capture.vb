@@ -90,7 +90,6 @@ Partial Public Class entryCamera
             updateStudentInfoCamera.yearlevel = yearlevel
             updateStudentInfoCamera.status = status
             updateStudentInfoCamera.exp_grad_date = exp_grad_date
-            updateStudentInfoCamera.email = email
             handOnProfile(updateStudentInfoCamera)
             ' Cancel hands back whatever temporaryPicture holds, not the camera frame.
             updateStudentInfoCamera.profilePicture.Image = temporaryPicture.Image
@@ -122,7 +121,6 @@ Partial Public Class entryCamera
             updateStudentInfoCamera.email = email
             updateStudentInfoCamera.cellno = cellno
             updateStudentInfoCamera.facebook = facebook
-            updateStudentInfoCamera.email = email
             updateStudentInfoCamera.yearlevel = yearlevel
             updateStudentInfoCamera.exp_grad_date = exp_grad_date
             updateStudentInfoCamera.status = status

@@ -323,7 +323,6 @@ Public Class updateStudentInfo
         entryCamera.cellno = cellNoTxt.Text
         entryCamera.facebook = facebookTxt.Text
         entryCamera.yearlevel = yearLevelCombo.Text
-        entryCamera.status = status
         entryCamera.email = emailTxt.Text
         entryCamera.exp_grad_date = exp_grad_date_combo.Text
         entryCamera.id = id
